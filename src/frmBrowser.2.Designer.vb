@@ -12,7 +12,7 @@ Partial Class frmBrowser
     Friend WithEvents ToolStripButtonForward As System.Windows.Forms.ToolStripButton
     Friend WithEvents ToolStripSeparator2 As System.Windows.Forms.ToolStripSeparator
     Friend WithEvents ToolStripButtonGoTo As System.Windows.Forms.ToolStripDropDownButton
-    Friend WithEvents TeldaNorToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents DorreLiacomToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents SuppliersToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents InstitutionsToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents YourLinkHereToolStripMenuItem1 As System.Windows.Forms.ToolStripMenuItem
@@ -44,4 +44,44 @@ Partial Class frmBrowser
     Friend WithEvents ToolStripMenuItem24 As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents ToolStripMenuItem25 As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents ToolStripMenuItem26 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripMenuItem27 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripMenuItem28 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripMenuItem29 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripMenuItem30 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripMenuItem31 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripMenuItem32 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripMenuItem33 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripMenuItem34 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripMenuItem35 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripMenuItem36 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripMenuItem37 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripMenuItem38 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripMenuItem39 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripMenuItem40 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripMenuItem41 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripMenuItem42 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripMenuItem43 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripMenuItem44 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripMenuItem45 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripMenuItem46 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripMenuItem47 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripMenuItem48 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripMenuItem49 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripMenuItem50 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripMenuItem51 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripMenuItem52 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripMenuItem53 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripMenuItem54 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripMenuItem55 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripMenuItem56 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripMenuItem57 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripMenuItem58 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripMenuItem59 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripMenuItem60 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripMenuItem61 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripMenuItem62 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripMenuItem63 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripMenuItem64 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripMenuItem65 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents OtherToolStripMenuItem1 As System.Windows.Forms.ToolStripMenuItem
 End Class

@@ -45,4 +45,44 @@ Partial Class frmBrowser
     Friend WithEvents ToolStripMenuItem93 As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents ToolStripMenuItem94 As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents ToolStripMenuItem95 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripMenuItem96 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripMenuItem97 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripMenuItem98 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripMenuItem99 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripMenuItem100 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripMenuItem101 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripMenuItem102 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripMenuItem103 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripMenuItem104 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripMenuItem105 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripMenuItem106 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripMenuItem107 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripMenuItem108 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripMenuItem109 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripMenuItem110 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripMenuItem111 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripMenuItem112 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripMenuItem113 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripMenuItem114 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripMenuItem115 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripMenuItem116 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripMenuItem117 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripMenuItem118 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripMenuItem119 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripMenuItem120 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripMenuItem121 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripMenuItem122 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripMenuItem123 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripMenuItem124 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripMenuItem125 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripMenuItem126 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripMenuItem127 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripMenuItem128 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripMenuItem129 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripMenuItem130 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripMenuItem131 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripMenuItem132 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripMenuItem133 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripMenuItem134 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripMenuItem135 As System.Windows.Forms.ToolStripMenuItem
 End Class
