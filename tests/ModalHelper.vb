@@ -2,37 +2,42 @@ Imports System.Reflection
 
 ''' <summary>
 ''' Drives the modal boxes that the forms open (MsgBox, InputBox, ShowDialog), which would block
-''' a test: a timer on the test's thread finds the next one while it is open and acts on it.
+''' a test: a timer on the test's thread finds them while they are open and acts on them.
 ''' </summary>
 Module ModalHelper
-    Public strLastMessage As String
+    Public lstMessages As New List(Of String)
 
-    Public Sub subOnNextModal(ByVal objAction As Action(Of Form))
+    ''' <summary>
+    ''' Each modal box that opens while the returned timer runs is handed to objAction until it
+    ''' closes. Dispose the timer to stop.
+    ''' </summary>
+    Public Function fncOnModal(ByVal objAction As Action(Of Form)) As Timer
         Dim objTimer As New Timer
         objTimer.Interval = 200
         AddHandler objTimer.Tick, Sub()
                                       For Each objForm As Form In Application.OpenForms
-                                          If objForm.Modal Then
-                                              objTimer.Stop()
+                                          If objForm.Modal And objForm.DialogResult = DialogResult.None Then
                                               objAction(objForm)
                                               Exit For
                                           End If
                                       Next
                                   End Sub
         objTimer.Start()
-    End Sub
+        Return objTimer
+    End Function
 
     ''' <summary>
-    ''' Keeps the box's message in strLastMessage, types strAnswer into its text box, if given,
-    ''' and closes it with objResult.
+    ''' Answers each box: keeps its message in lstMessages, types strAnswer into its text box, if
+    ''' given, and closes it with objResult.
     ''' </summary>
-    Public Sub subAnswerNextBox(Optional ByVal strAnswer As String = Nothing, Optional ByVal objResult As DialogResult = DialogResult.OK)
-        subOnNextModal(Sub(objForm)
-                           strLastMessage = fncMessageOf(objForm)
-                           If strAnswer IsNot Nothing Then fncFind(Of TextBox)(objForm).Text = strAnswer
-                           objForm.DialogResult = objResult
-                       End Sub)
-    End Sub
+    Public Function fncAnswerBoxes(Optional ByVal strAnswer As String = Nothing, Optional ByVal objResult As DialogResult = DialogResult.OK) As Timer
+        lstMessages.Clear()
+        Return fncOnModal(Sub(objForm)
+                              lstMessages.Add(fncMessageOf(objForm))
+                              If strAnswer IsNot Nothing Then fncFind(Of TextBox)(objForm).Text = strAnswer
+                              objForm.DialogResult = objResult
+                          End Sub)
+    End Function
 
     ''' <summary>
     ''' A message box draws its text, so the text is read from the box's own string fields.
