@@ -5,7 +5,7 @@ Partial Public Class frmBrowser
     ''' All handlers show this one text when Navigate throws, so changing it changes the failure
     ''' message for every link in every group.
     ''' </summary>
-    Dim strMessage As String
+    Dim strMessage As String = "Unable to open link that was clicked."
 
     ''' <summary>
     ''' Every handler in this form follows one pattern: it reads one My.Settings link and shows it
@@ -28,23 +28,9 @@ Partial Public Class frmBrowser
 
 
     ''' <summary>
-    ''' Item numbers do not follow setting order here: item 76 opens InstURL17 while item 75 opens
-    ''' InstURL18. Find a link by the setting it reads, not by the item number.
+    ''' Item 76 opens InstURL18, the 18th link that Timer1_Tick names it after.
     ''' </summary>
     Private Sub ToolStripMenuItem76_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripMenuItem76.Click
-        Try
-            WebBrowser1.Navigate(My.Settings.InstURL17)
-        Catch ex As Exception
-            MsgBox(strMessage, MsgBoxStyle.Information)
-
-        End Try
-    End Sub
-
-    ''' <summary>
-    ''' Item 75 reads InstURL18, one index above item 76. Swapping the two settings would swap what
-    ''' these two entries open.
-    ''' </summary>
-    Private Sub ToolStripMenuItem75_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripMenuItem75.Click
         Try
             WebBrowser1.Navigate(My.Settings.InstURL18)
         Catch ex As Exception
@@ -54,8 +40,19 @@ Partial Public Class frmBrowser
     End Sub
 
     ''' <summary>
-    ''' Item 77 opens InstURL19, so items 74 to 77 cover InstURL16 to InstURL19 in the order 16, 17,
-    ''' 18, 19 only when read as 74, 76, 75, 77.
+    ''' Item 75 opens InstURL17, the 17th link that Timer1_Tick names it after.
+    ''' </summary>
+    Private Sub ToolStripMenuItem75_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripMenuItem75.Click
+        Try
+            WebBrowser1.Navigate(My.Settings.InstURL17)
+        Catch ex As Exception
+            MsgBox(strMessage, MsgBoxStyle.Information)
+
+        End Try
+    End Sub
+
+    ''' <summary>
+    ''' Item 77 opens InstURL19, so items 74 to 77 cover InstURL16 to InstURL19 in order.
     ''' </summary>
     Private Sub ToolStripMenuItem77_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripMenuItem77.Click
         Try
@@ -344,7 +341,7 @@ Partial Public Class frmBrowser
     ''' <summary>
     ''' Item 27 opens SoftURL8, following the same nineteen-step offset as items 20 to 26 above.
     ''' </summary>
-    Private Sub ToolStripMenuItem27_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub ToolStripMenuItem27_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripMenuItem27.Click
         Try
             WebBrowser1.Navigate(My.Settings.SoftURL8)
         Catch ex As Exception
@@ -353,7 +350,7 @@ Partial Public Class frmBrowser
         End Try
     End Sub
 
-    Private Sub ToolStripMenuItem28_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub ToolStripMenuItem28_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripMenuItem28.Click
         Try
             WebBrowser1.Navigate(My.Settings.SoftURL9)
         Catch ex As Exception
@@ -362,7 +359,7 @@ Partial Public Class frmBrowser
         End Try
     End Sub
 
-    Private Sub ToolStripMenuItem29_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub ToolStripMenuItem29_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripMenuItem29.Click
         Try
             WebBrowser1.Navigate(My.Settings.SoftURL10)
         Catch ex As Exception
@@ -371,7 +368,7 @@ Partial Public Class frmBrowser
         End Try
     End Sub
 
-    Private Sub ToolStripMenuItem30_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub ToolStripMenuItem30_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripMenuItem30.Click
         Try
             WebBrowser1.Navigate(My.Settings.SoftURL11)
         Catch ex As Exception
@@ -380,7 +377,7 @@ Partial Public Class frmBrowser
         End Try
     End Sub
 
-    Private Sub ToolStripMenuItem31_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub ToolStripMenuItem31_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripMenuItem31.Click
         Try
             WebBrowser1.Navigate(My.Settings.SoftURL12)
         Catch ex As Exception
@@ -389,7 +386,7 @@ Partial Public Class frmBrowser
         End Try
     End Sub
 
-    Private Sub ToolStripMenuItem32_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub ToolStripMenuItem32_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripMenuItem32.Click
         Try
             WebBrowser1.Navigate(My.Settings.SoftURL13)
         Catch ex As Exception
@@ -398,7 +395,7 @@ Partial Public Class frmBrowser
         End Try
     End Sub
 
-    Private Sub ToolStripMenuItem33_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub ToolStripMenuItem33_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripMenuItem33.Click
         Try
             WebBrowser1.Navigate(My.Settings.SoftURL14)
         Catch ex As Exception
@@ -407,7 +404,7 @@ Partial Public Class frmBrowser
         End Try
     End Sub
 
-    Private Sub ToolStripMenuItem34_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub ToolStripMenuItem34_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripMenuItem34.Click
         Try
             WebBrowser1.Navigate(My.Settings.SoftURL15)
         Catch ex As Exception
@@ -416,7 +413,7 @@ Partial Public Class frmBrowser
         End Try
     End Sub
 
-    Private Sub ToolStripMenuItem35_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub ToolStripMenuItem35_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripMenuItem35.Click
         Try
             WebBrowser1.Navigate(My.Settings.SoftURL16)
         Catch ex As Exception
@@ -425,7 +422,7 @@ Partial Public Class frmBrowser
         End Try
     End Sub
 
-    Private Sub ToolStripMenuItem36_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub ToolStripMenuItem36_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripMenuItem36.Click
         Try
             WebBrowser1.Navigate(My.Settings.SoftURL17)
         Catch ex As Exception
@@ -434,7 +431,7 @@ Partial Public Class frmBrowser
         End Try
     End Sub
 
-    Private Sub ToolStripMenuItem37_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub ToolStripMenuItem37_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripMenuItem37.Click
         Try
             WebBrowser1.Navigate(My.Settings.SoftURL18)
         Catch ex As Exception
@@ -447,7 +444,7 @@ Partial Public Class frmBrowser
     ''' Item 38 opens SoftURL19, the highest software index reached through the numbered items.
     ''' SoftURL20 is reached only through YourLinkeHereToolStripMenuItem.
     ''' </summary>
-    Private Sub ToolStripMenuItem38_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub ToolStripMenuItem38_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripMenuItem38.Click
         Try
             WebBrowser1.Navigate(My.Settings.SoftURL19)
         Catch ex As Exception
@@ -473,7 +470,7 @@ Partial Public Class frmBrowser
     ''' In the other-links group, items 39 to 45 open OthrURL1 to OthrURL7. The item number is
     ''' thirty-eight above the setting index, so item 42 opens OthrURL4.
     ''' </summary>
-    Private Sub ToolStripMenuItem39_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub ToolStripMenuItem39_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripMenuItem39.Click
         Try
             WebBrowser1.Navigate(My.Settings.OthrURL1)
         Catch ex As Exception
@@ -482,7 +479,7 @@ Partial Public Class frmBrowser
         End Try
     End Sub
 
-    Private Sub ToolStripMenuItem40_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub ToolStripMenuItem40_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripMenuItem40.Click
         Try
             WebBrowser1.Navigate(My.Settings.OthrURL2)
         Catch ex As Exception
@@ -491,7 +488,7 @@ Partial Public Class frmBrowser
         End Try
     End Sub
 
-    Private Sub ToolStripMenuItem41_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub ToolStripMenuItem41_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripMenuItem41.Click
         Try
             WebBrowser1.Navigate(My.Settings.OthrURL3)
         Catch ex As Exception
@@ -500,7 +497,7 @@ Partial Public Class frmBrowser
         End Try
     End Sub
 
-    Private Sub ToolStripMenuItem42_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub ToolStripMenuItem42_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripMenuItem42.Click
         Try
             WebBrowser1.Navigate(My.Settings.OthrURL4)
         Catch ex As Exception
@@ -509,7 +506,7 @@ Partial Public Class frmBrowser
         End Try
     End Sub
 
-    Private Sub ToolStripMenuItem43_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub ToolStripMenuItem43_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripMenuItem43.Click
         Try
             WebBrowser1.Navigate(My.Settings.OthrURL5)
         Catch ex As Exception
@@ -518,7 +515,7 @@ Partial Public Class frmBrowser
         End Try
     End Sub
 
-    Private Sub ToolStripMenuItem44_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub ToolStripMenuItem44_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripMenuItem44.Click
         Try
             WebBrowser1.Navigate(My.Settings.OthrURL6)
         Catch ex As Exception
@@ -530,7 +527,7 @@ Partial Public Class frmBrowser
     ''' <summary>
     ''' Item 45 opens OthrURL7, the highest other-links setting read in this form.
     ''' </summary>
-    Private Sub ToolStripMenuItem45_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub ToolStripMenuItem45_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripMenuItem45.Click
         Try
             WebBrowser1.Navigate(My.Settings.OthrURL7)
         Catch ex As Exception

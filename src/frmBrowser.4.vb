@@ -16,7 +16,7 @@ Partial Public Class frmBrowser
             Dim localFile As String = System.Windows.Forms.Application.StartupPath & "\" & "Links.cfg"
 
             Dim name As String = "/Links.cfg"
-            Dim url As String = "http://www.telrenix.com"
+            Dim url As String = My.Settings.LinksURL
 
             webFile = url & name
 

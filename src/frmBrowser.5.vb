@@ -210,7 +210,7 @@ Partial Public Class frmBrowser
         End Try
     End Sub
 
-    Private Sub ToolStripMenuItem96_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub ToolStripMenuItem96_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripMenuItem96.Click
         Try
             WebBrowser1.Navigate(My.Settings.EngrURL18)
         Catch ex As Exception
@@ -218,7 +218,7 @@ Partial Public Class frmBrowser
         End Try
     End Sub
 
-    Private Sub ToolStripMenuItem97_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub ToolStripMenuItem97_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripMenuItem97.Click
         Try
             WebBrowser1.Navigate(My.Settings.EngrURL19)
         Catch ex As Exception
@@ -226,7 +226,7 @@ Partial Public Class frmBrowser
         End Try
     End Sub
 
-    Private Sub ToolStripMenuItem98_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub ToolStripMenuItem98_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripMenuItem98.Click
         Try
             WebBrowser1.Navigate(My.Settings.EngrURL20)
         Catch ex As Exception
@@ -239,7 +239,7 @@ Partial Public Class frmBrowser
     ''' 20, so the item number minus 98 gives the setting index, for example item 105 opens
     ''' DtlrURL7.
     ''' </summary>
-    Private Sub ToolStripMenuItem99_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub ToolStripMenuItem99_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripMenuItem99.Click
         Try
             WebBrowser1.Navigate(My.Settings.DtlrURL1)
         Catch ex As Exception
@@ -247,7 +247,7 @@ Partial Public Class frmBrowser
         End Try
     End Sub
 
-    Private Sub ToolStripMenuItem100_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub ToolStripMenuItem100_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripMenuItem100.Click
         Try
             WebBrowser1.Navigate(My.Settings.DtlrURL2)
         Catch ex As Exception
@@ -255,7 +255,7 @@ Partial Public Class frmBrowser
         End Try
     End Sub
 
-    Private Sub ToolStripMenuItem101_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub ToolStripMenuItem101_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripMenuItem101.Click
         Try
             WebBrowser1.Navigate(My.Settings.DtlrURL3)
         Catch ex As Exception
@@ -263,7 +263,7 @@ Partial Public Class frmBrowser
         End Try
     End Sub
 
-    Private Sub ToolStripMenuItem102_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub ToolStripMenuItem102_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripMenuItem102.Click
         Try
             WebBrowser1.Navigate(My.Settings.DtlrURL4)
         Catch ex As Exception
@@ -271,7 +271,7 @@ Partial Public Class frmBrowser
         End Try
     End Sub
 
-    Private Sub ToolStripMenuItem103_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub ToolStripMenuItem103_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripMenuItem103.Click
         Try
             WebBrowser1.Navigate(My.Settings.DtlrURL5)
         Catch ex As Exception
@@ -279,7 +279,7 @@ Partial Public Class frmBrowser
         End Try
     End Sub
 
-    Private Sub ToolStripMenuItem104_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub ToolStripMenuItem104_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripMenuItem104.Click
         Try
             WebBrowser1.Navigate(My.Settings.DtlrURL6)
         Catch ex As Exception
@@ -287,7 +287,7 @@ Partial Public Class frmBrowser
         End Try
     End Sub
 
-    Private Sub ToolStripMenuItem105_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub ToolStripMenuItem105_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripMenuItem105.Click
         Try
             WebBrowser1.Navigate(My.Settings.DtlrURL7)
         Catch ex As Exception
@@ -295,7 +295,7 @@ Partial Public Class frmBrowser
         End Try
     End Sub
 
-    Private Sub ToolStripMenuItem106_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub ToolStripMenuItem106_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripMenuItem106.Click
         Try
             WebBrowser1.Navigate(My.Settings.DtlrURL8)
         Catch ex As Exception
@@ -303,7 +303,7 @@ Partial Public Class frmBrowser
         End Try
     End Sub
 
-    Private Sub ToolStripMenuItem107_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub ToolStripMenuItem107_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripMenuItem107.Click
         Try
             WebBrowser1.Navigate(My.Settings.DtlrURL9)
         Catch ex As Exception
@@ -311,7 +311,7 @@ Partial Public Class frmBrowser
         End Try
     End Sub
 
-    Private Sub ToolStripMenuItem108_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub ToolStripMenuItem108_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripMenuItem108.Click
         Try
             WebBrowser1.Navigate(My.Settings.DtlrURL10)
         Catch ex As Exception
@@ -319,7 +319,7 @@ Partial Public Class frmBrowser
         End Try
     End Sub
 
-    Private Sub ToolStripMenuItem109_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub ToolStripMenuItem109_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripMenuItem109.Click
         Try
             WebBrowser1.Navigate(My.Settings.DtlrURL11)
         Catch ex As Exception
@@ -327,7 +327,7 @@ Partial Public Class frmBrowser
         End Try
     End Sub
 
-    Private Sub ToolStripMenuItem110_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub ToolStripMenuItem110_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripMenuItem110.Click
         Try
             WebBrowser1.Navigate(My.Settings.DtlrURL12)
         Catch ex As Exception
@@ -335,7 +335,7 @@ Partial Public Class frmBrowser
         End Try
     End Sub
 
-    Private Sub ToolStripMenuItem111_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub ToolStripMenuItem111_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripMenuItem111.Click
         Try
             WebBrowser1.Navigate(My.Settings.DtlrURL13)
         Catch ex As Exception
@@ -343,7 +343,7 @@ Partial Public Class frmBrowser
         End Try
     End Sub
 
-    Private Sub ToolStripMenuItem112_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub ToolStripMenuItem112_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripMenuItem112.Click
         Try
             WebBrowser1.Navigate(My.Settings.DtlrURL14)
         Catch ex As Exception
@@ -351,7 +351,7 @@ Partial Public Class frmBrowser
         End Try
     End Sub
 
-    Private Sub ToolStripMenuItem113_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub ToolStripMenuItem113_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripMenuItem113.Click
         Try
             WebBrowser1.Navigate(My.Settings.DtlrURL15)
         Catch ex As Exception
@@ -359,7 +359,7 @@ Partial Public Class frmBrowser
         End Try
     End Sub
 
-    Private Sub ToolStripMenuItem114_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub ToolStripMenuItem114_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripMenuItem114.Click
         Try
             WebBrowser1.Navigate(My.Settings.DtlrURL16)
         Catch ex As Exception
@@ -367,7 +367,7 @@ Partial Public Class frmBrowser
         End Try
     End Sub
 
-    Private Sub ToolStripMenuItem115_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub ToolStripMenuItem115_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripMenuItem115.Click
         Try
             WebBrowser1.Navigate(My.Settings.DtlrURL17)
         Catch ex As Exception
@@ -375,7 +375,7 @@ Partial Public Class frmBrowser
         End Try
     End Sub
 
-    Private Sub ToolStripMenuItem116_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub ToolStripMenuItem116_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripMenuItem116.Click
         Try
             WebBrowser1.Navigate(My.Settings.DtlrURL18)
         Catch ex As Exception
@@ -383,7 +383,7 @@ Partial Public Class frmBrowser
         End Try
     End Sub
 
-    Private Sub ToolStripMenuItem117_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub ToolStripMenuItem117_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripMenuItem117.Click
         Try
             WebBrowser1.Navigate(My.Settings.DtlrURL19)
         Catch ex As Exception
@@ -391,7 +391,7 @@ Partial Public Class frmBrowser
         End Try
     End Sub
 
-    Private Sub ToolStripMenuItem118_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub ToolStripMenuItem118_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripMenuItem118.Click
         Try
             WebBrowser1.Navigate(My.Settings.DtlrURL20)
         Catch ex As Exception
@@ -404,7 +404,7 @@ Partial Public Class frmBrowser
     ''' through 9, so the item number minus 118 gives the setting index, for example item 123 opens
     ''' FabrURL5.
     ''' </summary>
-    Private Sub ToolStripMenuItem119_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub ToolStripMenuItem119_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripMenuItem119.Click
         Try
             WebBrowser1.Navigate(My.Settings.FabrURL1)
         Catch ex As Exception
@@ -412,7 +412,7 @@ Partial Public Class frmBrowser
         End Try
     End Sub
 
-    Private Sub ToolStripMenuItem120_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub ToolStripMenuItem120_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripMenuItem120.Click
         Try
             WebBrowser1.Navigate(My.Settings.FabrURL2)
         Catch ex As Exception
@@ -420,7 +420,7 @@ Partial Public Class frmBrowser
         End Try
     End Sub
 
-    Private Sub ToolStripMenuItem121_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub ToolStripMenuItem121_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripMenuItem121.Click
         Try
             WebBrowser1.Navigate(My.Settings.FabrURL3)
         Catch ex As Exception
@@ -428,7 +428,7 @@ Partial Public Class frmBrowser
         End Try
     End Sub
 
-    Private Sub ToolStripMenuItem122_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub ToolStripMenuItem122_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripMenuItem122.Click
         Try
             WebBrowser1.Navigate(My.Settings.FabrURL4)
         Catch ex As Exception
@@ -436,7 +436,7 @@ Partial Public Class frmBrowser
         End Try
     End Sub
 
-    Private Sub ToolStripMenuItem123_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub ToolStripMenuItem123_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripMenuItem123.Click
         Try
             WebBrowser1.Navigate(My.Settings.FabrURL5)
         Catch ex As Exception
@@ -444,7 +444,7 @@ Partial Public Class frmBrowser
         End Try
     End Sub
 
-    Private Sub ToolStripMenuItem124_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub ToolStripMenuItem124_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripMenuItem124.Click
         Try
             WebBrowser1.Navigate(My.Settings.FabrURL6)
         Catch ex As Exception
@@ -452,7 +452,7 @@ Partial Public Class frmBrowser
         End Try
     End Sub
 
-    Private Sub ToolStripMenuItem125_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub ToolStripMenuItem125_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripMenuItem125.Click
         Try
             WebBrowser1.Navigate(My.Settings.FabrURL7)
         Catch ex As Exception
@@ -460,7 +460,7 @@ Partial Public Class frmBrowser
         End Try
     End Sub
 
-    Private Sub ToolStripMenuItem126_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub ToolStripMenuItem126_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripMenuItem126.Click
         Try
             WebBrowser1.Navigate(My.Settings.FabrURL8)
         Catch ex As Exception
@@ -468,7 +468,7 @@ Partial Public Class frmBrowser
         End Try
     End Sub
 
-    Private Sub ToolStripMenuItem127_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub ToolStripMenuItem127_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripMenuItem127.Click
         Try
             WebBrowser1.Navigate(My.Settings.FabrURL9)
         Catch ex As Exception

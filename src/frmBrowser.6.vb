@@ -13,7 +13,7 @@ Partial Public Class frmBrowser
     ''' open FabrURL10 to FabrURL20 (setting = item - 118, e.g. 131 opens FabrURL13). Keep that
     ''' offset when adding or renumbering items.
     ''' </summary>
-    Private Sub ToolStripMenuItem128_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub ToolStripMenuItem128_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripMenuItem128.Click
         Try
             ' Navigate only starts the load and returns. An unreachable host or a failed page does
             ' not throw here, so this Catch only sees errors raised when the call is made.
@@ -23,7 +23,7 @@ Partial Public Class frmBrowser
         End Try
     End Sub
 
-    Private Sub ToolStripMenuItem129_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub ToolStripMenuItem129_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripMenuItem129.Click
         Try
             WebBrowser1.Navigate(My.Settings.FabrURL11)
         Catch ex As Exception
@@ -31,7 +31,7 @@ Partial Public Class frmBrowser
         End Try
     End Sub
 
-    Private Sub ToolStripMenuItem130_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub ToolStripMenuItem130_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripMenuItem130.Click
         Try
             WebBrowser1.Navigate(My.Settings.FabrURL12)
         Catch ex As Exception
@@ -39,7 +39,7 @@ Partial Public Class frmBrowser
         End Try
     End Sub
 
-    Private Sub ToolStripMenuItem131_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub ToolStripMenuItem131_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripMenuItem131.Click
         Try
             WebBrowser1.Navigate(My.Settings.FabrURL13)
         Catch ex As Exception
@@ -47,7 +47,7 @@ Partial Public Class frmBrowser
         End Try
     End Sub
 
-    Private Sub ToolStripMenuItem132_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub ToolStripMenuItem132_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripMenuItem132.Click
         Try
             WebBrowser1.Navigate(My.Settings.FabrURL14)
         Catch ex As Exception
@@ -55,7 +55,7 @@ Partial Public Class frmBrowser
         End Try
     End Sub
 
-    Private Sub ToolStripMenuItem133_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub ToolStripMenuItem133_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripMenuItem133.Click
         Try
             WebBrowser1.Navigate(My.Settings.FabrURL15)
         Catch ex As Exception
@@ -63,7 +63,7 @@ Partial Public Class frmBrowser
         End Try
     End Sub
 
-    Private Sub ToolStripMenuItem134_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub ToolStripMenuItem134_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripMenuItem134.Click
         Try
             WebBrowser1.Navigate(My.Settings.FabrURL16)
         Catch ex As Exception
@@ -71,7 +71,7 @@ Partial Public Class frmBrowser
         End Try
     End Sub
 
-    Private Sub ToolStripMenuItem135_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub ToolStripMenuItem135_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripMenuItem135.Click
         Try
             WebBrowser1.Navigate(My.Settings.FabrURL17)
         Catch ex As Exception

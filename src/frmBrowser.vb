@@ -103,7 +103,7 @@ Partial Public Class frmBrowser
         Timer1.Start()
     End Sub
 
-    Private Sub ToolStripMenuItem59_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub ToolStripMenuItem59_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripMenuItem59.Click
         Try
             ' Each quick link reads its InstURL setting when clicked. A failure shows strMessage
             ' and leaves the current page in place.
@@ -113,7 +113,7 @@ Partial Public Class frmBrowser
         End Try
     End Sub
 
-    Private Sub ToolStripMenuItem60_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub ToolStripMenuItem60_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripMenuItem60.Click
         Try
             WebBrowser1.Navigate(My.Settings.InstURL2)
         Catch ex As Exception
@@ -121,7 +121,7 @@ Partial Public Class frmBrowser
         End Try
     End Sub
 
-    Private Sub ToolStripMenuItem61_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub ToolStripMenuItem61_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripMenuItem61.Click
         Try
             WebBrowser1.Navigate(My.Settings.InstURL3)
         Catch ex As Exception
@@ -129,7 +129,7 @@ Partial Public Class frmBrowser
         End Try
     End Sub
 
-    Private Sub ToolStripMenuItem62_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub ToolStripMenuItem62_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripMenuItem62.Click
         Try
             WebBrowser1.Navigate(My.Settings.InstURL4)
         Catch ex As Exception
@@ -137,7 +137,7 @@ Partial Public Class frmBrowser
         End Try
     End Sub
 
-    Private Sub ToolStripMenuItem63_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub ToolStripMenuItem63_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripMenuItem63.Click
         Try
             WebBrowser1.Navigate(My.Settings.InstURL5)
         Catch ex As Exception
@@ -145,7 +145,7 @@ Partial Public Class frmBrowser
         End Try
     End Sub
 
-    Private Sub ToolStripMenuItem64_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub ToolStripMenuItem64_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripMenuItem64.Click
         Try
             WebBrowser1.Navigate(My.Settings.InstURL6)
         Catch ex As Exception
@@ -153,7 +153,7 @@ Partial Public Class frmBrowser
         End Try
     End Sub
 
-    Private Sub ToolStripMenuItem65_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub ToolStripMenuItem65_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripMenuItem65.Click
         Try
             WebBrowser1.Navigate(My.Settings.InstURL7)
         Catch ex As Exception
