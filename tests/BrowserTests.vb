@@ -7,10 +7,7 @@ Public Class BrowserTests
     Inherits SuiteTest
 
     Private Function fncLaunchBrowser() As frmBrowser
-        Dim objSplash As New SplashScreen
-        objSplash.Show()
-        subWaitFor(Function() objSplash.Panel1.Visible)
-        objSplash.Button3.PerformClick()
+        fncOpenSplash().Button3.PerformClick()
         Return frm_Browser
     End Function
 

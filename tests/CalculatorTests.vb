@@ -4,10 +4,7 @@ Public Class CalculatorTests
     Inherits SuiteTest
 
     Private Function fncLaunchCalculator() As frmCalculator
-        Dim objSplash As New SplashScreen
-        objSplash.Show()
-        subWaitFor(Function() objSplash.Panel1.Visible)
-        objSplash.Button1.PerformClick()
+        fncOpenSplash().Button1.PerformClick()
         Return frm_Calculator
     End Function
 

@@ -1,14 +1,6 @@
 Public Class LauncherTests
     Inherits SuiteTest
 
-    Private Function fncOpenSplash() As SplashScreen
-        Dim objSplash As New SplashScreen
-        objSplash.Show()
-        ' The launcher buttons show a second after the splash.
-        subWaitFor(Function() objSplash.Panel1.Visible)
-        Return objSplash
-    End Function
-
     <Fact>
     Public Sub HideOnStartupIsReadBackByTheNextSplash()
         Dim objSplash As SplashScreen = fncOpenSplash()

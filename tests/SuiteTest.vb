@@ -17,6 +17,16 @@ Public MustInherit Class SuiteTest
         subReset()
     End Sub
 
+    ''' <summary>
+    ''' Opens the launcher and waits for its buttons, which show a second after the splash.
+    ''' </summary>
+    Protected Function fncOpenSplash() As SplashScreen
+        Dim objSplash As New SplashScreen
+        objSplash.Show()
+        subWaitFor(Function() objSplash.Panel1.Visible)
+        Return objSplash
+    End Function
+
     Private Sub subReset()
         Try
             DeleteSetting("GalleFen")

@@ -2,10 +2,7 @@ Public Class ToolboxTests
     Inherits SuiteTest
 
     Private Function fncLaunchToolbox() As frmToolbox
-        Dim objSplash As New SplashScreen
-        objSplash.Show()
-        subWaitFor(Function() objSplash.Panel1.Visible)
-        objSplash.Button2.PerformClick()
+        fncOpenSplash().Button2.PerformClick()
         Return frm_Toolbox
     End Function
 
