@@ -99,7 +99,7 @@ Public Class frmTimelog
         strtag = Replace(strtag, ",", "")
 
         If Not strname = "" Then
-            If xmldoc.FindChild2(strname) Then
+            If xmldoc.FindChild2(strtag) Then
                 MsgBox("This Project Already Exists!", MsgBoxStyle.Information)
             Else
                 Dim xmlNode As ChilkatXml
@@ -161,7 +161,7 @@ Public Class frmTimelog
             Dim msg As MsgBoxResult
             msg = MsgBox("A Project Must Have At Least One Task.  If You Delete This Task The Project Will Also Be Deleted!" & vbNewLine & vbNewLine & "Are You Sure You Want To Delete This Task?", MsgBoxStyle.Critical + MsgBoxStyle.YesNo + MsgBoxStyle.Question)
             If msg = MsgBoxResult.Yes Then
-                xmlgroup.RemoveChild(ListView1.SelectedItems(0).Tag)
+                xmldoc.RemoveChild(ListView1.SelectedItems(0).Group.Name)
                 xmldoc.SaveXml(strPath)
                 fncFillList()
             End If
@@ -190,7 +190,7 @@ Public Class frmTimelog
         strtag = Replace(strtag, ",", "")
 
         If Not strname = "" Then
-            If xmldoc.FindChild2(strname) Then
+            If xmlgroup.FindChild2(strtag) Then
                 MsgBox("This Task Already Exists!", MsgBoxStyle.Information)
             Else
                 Dim xmlNode As ChilkatXml

@@ -28,13 +28,15 @@ Module ModalHelper
 
     ''' <summary>
     ''' Answers each box: keeps its message in lstMessages, types strAnswer into its text box, if
-    ''' given, and closes it with objResult.
+    ''' both are there, and closes it with objResult.
     ''' </summary>
     Public Function fncAnswerBoxes(Optional ByVal strAnswer As String = Nothing, Optional ByVal objResult As DialogResult = DialogResult.OK) As Timer
         lstMessages.Clear()
         Return fncOnModal(Sub(objForm)
                               lstMessages.Add(fncMessageOf(objForm))
-                              If strAnswer IsNot Nothing Then fncFind(Of TextBox)(objForm).Text = strAnswer
+                              For Each objBox As TextBox In fncFindAll(Of TextBox)(objForm)
+                                  If strAnswer IsNot Nothing Then objBox.Text = strAnswer
+                              Next
                               objForm.DialogResult = objResult
                           End Sub)
     End Function
@@ -60,10 +62,6 @@ Module ModalHelper
             lstFound.AddRange(fncFindAll(Of T)(objChild))
         Next
         Return lstFound
-    End Function
-
-    Public Function fncFind(Of T As Control)(ByVal objParent As Control) As T
-        Return fncFindAll(Of T)(objParent)(0)
     End Function
 
     ''' <summary>

@@ -71,7 +71,23 @@ Public Class TimelogTests
     End Sub
 
     <Fact>
-    Public Sub DeletingTheLastTaskAsksFirstAndNoKeepsIt()
+    Public Sub DuplicateProjectAndTaskNamesAreRefused()
+        Dim objTimelog As frmTimelog = fncAddMapleGroveArena()
+        subClickAnswering(objTimelog.ToolStripButtonNewProject, "Maple Grove Arena")
+        Assert.Contains("This Project Already Exists!", lstMessages(1))
+
+        objTimelog.ListView1.Items(0).Selected = True
+        subClickAnswering(objTimelog.ToolStripButtonAddTask, "Edit Grids")
+        objTimelog.ListView1.Items(0).Selected = True
+        subClickAnswering(objTimelog.ToolStripButtonAddTask, "Edit Grids")
+        Assert.Contains("This Task Already Exists!", lstMessages(1))
+
+        Assert.Equal(1, fncSaved().SelectNodes("/root/MapleGroveArena").Count)
+        Assert.Equal(1, fncSaved().SelectNodes("/root/MapleGroveArena/EditGrids").Count)
+    End Sub
+
+    <Fact>
+    Public Sub DeletingTheLastTaskAsksFirstNoKeepsItAndYesDeletesTheProject()
         Dim objTimelog As frmTimelog = fncAddMapleGroveArena()
         Using objAnswer As Timer = fncAnswerBoxes(Nothing, DialogResult.No)
             objTimelog.ToolStripButtonDeleteTask.PerformClick()
@@ -80,6 +96,13 @@ Public Class TimelogTests
         Assert.Contains("Are You Sure You Want To Delete This Task?", Assert.Single(lstMessages))
         Assert.NotNull(fncSaved().DocumentElement("MapleGroveArena")("Task1"))
         Assert.Single(objTimelog.ListView1.Items)
+
+        objTimelog.ListView1.Items(0).Selected = True
+        Using objAnswer As Timer = fncAnswerBoxes(Nothing, DialogResult.Yes)
+            objTimelog.ToolStripButtonDeleteTask.PerformClick()
+        End Using
+        Assert.False(fncSaved().DocumentElement.HasChildNodes)
+        Assert.Empty(objTimelog.ListView1.Groups)
     End Sub
 
     <Fact>
