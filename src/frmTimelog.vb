@@ -64,8 +64,8 @@ Public Class frmTimelog
                     For k As Long = 0 To ttask.NumChildren - 1
                         Dim tday As ChilkatXml
                         tday = ttask.GetChild(k)
-                        ' Removing "Day-" leaves "MM-dd-yyyy" for DateValue to read.
-                        dblDay = DateValue(Replace(tday.Tag, "Day-", ""))
+                        ' Removing "Day-" leaves "MM-dd-yyyy", read the same in every culture.
+                        dblDay = Date.ParseExact(Replace(tday.Tag, "Day-", ""), "MM-dd-yyyy", Globalization.CultureInfo.InvariantCulture)
                         If dblDay >= DateTimePicker1.Value And dblDay <= DateTimePicker2.Value Then
                             dblTotal += tday.Content
                             dblDaySum += tday.Content
@@ -99,7 +99,7 @@ Public Class frmTimelog
         strtag = Replace(strtag, ",", "")
 
         If Not strname = "" Then
-            If xmldoc.FindChild2(strtag) Then
+            If xmldoc.FindChild(strtag) IsNot Nothing Then
                 MsgBox("This Project Already Exists!", MsgBoxStyle.Information)
             Else
                 Dim xmlNode As ChilkatXml
@@ -117,12 +117,14 @@ Public Class frmTimelog
 
     Private Sub ToolStripButtonDeleteProject_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripButtonDeleteProject.Click
         ' A task row must be selected. The project is found through that row's group.
+        If ListView1.SelectedItems.Count = 0 Then Exit Sub
         xmldoc.RemoveChild(ListView1.SelectedItems(0).Group.Name)
         xmldoc.SaveXml(strPath)
         fncFillList()
     End Sub
 
     Private Sub ToolStripButtonTaskEdit_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripButtonTaskEdit.Click
+        If ListView1.SelectedItems.Count = 0 Then Exit Sub
         Dim xmlgroup As ChilkatXml
         xmlgroup = xmldoc.FindChild(ListView1.SelectedItems(0).Group.Name)
         Dim xmlItem As ChilkatXml
@@ -151,7 +153,7 @@ Public Class frmTimelog
     End Sub
 
     Private Sub ToolStripButtonDeleteTask_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripButtonDeleteTask.Click
-
+        If ListView1.SelectedItems.Count = 0 Then Exit Sub
         Dim xmlgroup As ChilkatXml
         xmlgroup = xmldoc.FindChild(ListView1.SelectedItems(0).Group.Name)
 
@@ -159,7 +161,7 @@ Public Class frmTimelog
         ' first.
         If xmlgroup.NumChildren < 2 Then
             Dim msg As MsgBoxResult
-            msg = MsgBox("A Project Must Have At Least One Task.  If You Delete This Task The Project Will Also Be Deleted!" & vbNewLine & vbNewLine & "Are You Sure You Want To Delete This Task?", MsgBoxStyle.Critical + MsgBoxStyle.YesNo + MsgBoxStyle.Question)
+            msg = MsgBox("A Project Must Have At Least One Task.  If You Delete This Task The Project Will Also Be Deleted!" & vbNewLine & vbNewLine & "Are You Sure You Want To Delete This Task?", MsgBoxStyle.Critical + MsgBoxStyle.YesNo)
             If msg = MsgBoxResult.Yes Then
                 xmldoc.RemoveChild(ListView1.SelectedItems(0).Group.Name)
                 xmldoc.SaveXml(strPath)
@@ -178,7 +180,7 @@ Public Class frmTimelog
     Private Sub ToolStripButtonAddTask_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripButtonAddTask.Click
         Dim strname As String = ""
         Dim strtag As String = ""
-
+        If ListView1.SelectedItems.Count = 0 Then Exit Sub
         Dim xmlgroup As ChilkatXml
         xmlgroup = xmldoc.FindChild(ListView1.SelectedItems(0).Group.Name)
 

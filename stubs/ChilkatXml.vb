@@ -23,8 +23,13 @@ Namespace CHILKATXMLLib
             Return True
         End Function
 
+        ''' <summary>
+        ''' Writes the element that this object stands on, with all that it holds.
+        ''' </summary>
         Public Function SaveXml(ByVal strPath As String) As Boolean
-            xmlElement.OwnerDocument.Save(strPath)
+            Dim xmlDoc As New XmlDocument
+            xmlDoc.AppendChild(xmlDoc.ImportNode(xmlElement, True))
+            xmlDoc.Save(strPath)
             Return True
         End Function
 
@@ -93,8 +98,14 @@ Namespace CHILKATXMLLib
             Return New ChilkatXml(xmlChild)
         End Function
 
+        ''' <summary>
+        ''' Moves this object onto the first child with this tag, if there is one.
+        ''' </summary>
         Public Function FindChild2(ByVal strTag As String) As Boolean
-            Return xmlElement.Item(strTag) IsNot Nothing
+            Dim xmlChild As XmlElement = xmlElement.Item(strTag)
+            If xmlChild Is Nothing Then Return False
+            xmlElement = xmlChild
+            Return True
         End Function
 
         Public Function RemoveChild(ByVal strTag As String) As Boolean

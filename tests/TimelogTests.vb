@@ -115,11 +115,36 @@ Public Class TimelogTests
     End Sub
 
     <Fact>
+    Public Sub ButtonsWithNoRowSelectedChangeNothing()
+        Dim objTimelog As frmTimelog = fncAddMapleGroveArena()
+        objTimelog.ListView1.SelectedItems.Clear()
+        Dim strSaved As String = IO.File.ReadAllText(strPath)
+
+        Using objAnswer As Timer = fncAnswerBoxes("Edit Grids", DialogResult.Yes)
+            For Each objButton As ToolStripButton In {objTimelog.ToolStripButtonDeleteProject, objTimelog.ToolStripButtonTaskEdit, objTimelog.ToolStripButtonDeleteTask, objTimelog.ToolStripButtonAddTask}
+                objButton.PerformClick()
+            Next
+        End Using
+        Assert.Empty(lstMessages)
+        Assert.Equal(strSaved, IO.File.ReadAllText(strPath))
+    End Sub
+
+    ''' <summary>
+    ''' The day tags are month first, also where the culture reads dates day first.
+    ''' </summary>
+    <Fact>
     Public Sub HoursShowTodaysSumForEachTask()
         Dim strOtherDay As String = "Day-" & Format(Today.AddDays(-1), "MM-dd-yyyy")
         IO.File.WriteAllText(strPath, "<root><Bridge>Bridge<Grids>Grids<" & strToday & ">2.5</" & strToday & "><" & strOtherDay & ">4</" & strOtherDay & "><" & strToday & ">3.75</" & strToday & "></Grids>" & _
-                                      "<Welds>Welds<" & strOtherDay & ">1</" & strOtherDay & "></Welds></Bridge></root>")
-        Dim objTimelog As frmTimelog = fncOpenTimelog()
+                                      "<Welds>Welds<" & strOtherDay & ">1</" & strOtherDay & "><Day-12-25-2020>8</Day-12-25-2020></Welds></Bridge></root>")
+        Dim objCulture As Globalization.CultureInfo = Threading.Thread.CurrentThread.CurrentCulture
+        Threading.Thread.CurrentThread.CurrentCulture = New Globalization.CultureInfo("en-GB")
+        Dim objTimelog As frmTimelog
+        Try
+            objTimelog = fncOpenTimelog()
+        Finally
+            Threading.Thread.CurrentThread.CurrentCulture = objCulture
+        End Try
 
         Dim objHours As Dictionary(Of String, String) = objTimelog.ListView1.Items.Cast(Of ListViewItem)().ToDictionary(Function(objItem) objItem.Text, Function(objItem) objItem.SubItems(1).Text)
         Assert.Equal("6.25", objHours("Grids"))
