@@ -7,10 +7,6 @@ Partial Public Class frmBrowser
     Private Sub Timer1_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Timer1.Tick
         Me.Timer1.Stop()
         Try
-            'check if file exists... delte if it does.
-            If File.Exists(Application.StartupPath & "\Links.cfg") Then
-                Kill(Application.StartupPath & "\Links.cfg")
-            End If
             Dim webFile As String
             ' Set this to the local file path where you want to put the data.
             Dim localFile As String = System.Windows.Forms.Application.StartupPath & "\" & "Links.cfg"
@@ -24,10 +20,14 @@ Partial Public Class frmBrowser
             Dim myWebRequest As HttpWebRequest = WebRequest.Create(webFile)
             myWebRequest.KeepAlive = False
             myWebRequest.Method = "GET"
-            If Not myWebRequest.IfModifiedSince.ToString = GetSetting("GalleFen", "Browser", "LastUpdatedDate", "") Then
-                SaveSetting("GalleFen", "Browser", "LastUpdatedDate", myWebRequest.IfModifiedSince.ToString)
-
-                Using myWebResponse As HttpWebResponse = myWebRequest.GetResponse()
+            Using myWebResponse As HttpWebResponse = myWebRequest.GetResponse()
+                ' The file is downloaded again only when the host's copy has changed since the last
+                ' download, which is recorded once the file is written.
+                If Not myWebResponse.LastModified.ToString = GetSetting("GalleFen", "Browser", "LastUpdatedDate", "") Then
+                    'check if file exists... delte if it does.
+                    If File.Exists(Application.StartupPath & "\Links.cfg") Then
+                        Kill(Application.StartupPath & "\Links.cfg")
+                    End If
 
                     'The response stream from the request for data
                     Using responseStream As Stream = myWebResponse.GetResponseStream
@@ -46,18 +46,20 @@ Partial Public Class frmBrowser
                         End Using
                         responseStream.Close()
                     End Using
+                    SaveSetting("GalleFen", "Browser", "LastUpdatedDate", myWebResponse.LastModified.ToString)
                     myWebResponse.Close()
-                End Using
+                End If
 
-            End If
+            End Using
         Catch ex As Exception
 
         End Try
 
+        Dim objReader As StreamReader = Nothing
         Try
             Dim TextLine As String
             Dim arrText() As String
-            Dim objReader As New StreamReader(System.Windows.Forms.Application.StartupPath & "\Links.cfg")
+            objReader = New StreamReader(System.Windows.Forms.Application.StartupPath & "\Links.cfg")
             TextLine = objReader.ReadLine()
             InstitutionsToolStripMenuItem.Text = TextLine
             TextLine = objReader.ReadLine()
@@ -883,7 +885,8 @@ Partial Public Class frmBrowser
             objReader.Close()
             ToolStripStatusLabel1.Text = "Finished Updating Links"
         Catch ex As Exception
-
+            ToolStripStatusLabel1.Text = "Unable To Update Links"
+            If objReader IsNot Nothing Then objReader.Close()
         End Try
         Me.Cursor = Cursors.Default
 

@@ -55,9 +55,11 @@ Partial Public Class frmBrowser
 
     Private Sub WebBrowser1_ProgressChanged(ByVal sender As Object, ByVal e As System.Windows.Forms.WebBrowserProgressChangedEventArgs) Handles WebBrowser1.ProgressChanged
         ' Maximum is set before Value so that Value is checked against the new range. Both are
-        ' Long values narrowed by CInt, which throws if a count exceeds the Integer range.
+        ' Long values narrowed by CInt, which throws if a count exceeds the Integer range. The
+        ' control reports -1, or more than the maximum, once a page has loaded, so Value is kept
+        ' within the range.
         ToolStripStatusLabel2.Maximum = CInt(e.MaximumProgress)
-        ToolStripStatusLabel2.Value = CInt(e.CurrentProgress)
+        ToolStripStatusLabel2.Value = Math.Min(Math.Max(CInt(e.CurrentProgress), 0), ToolStripStatusLabel2.Maximum)
     End Sub
 
     Private Sub WebBrowser1_StatusTextChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles WebBrowser1.StatusTextChanged
@@ -72,9 +74,9 @@ Partial Public Class frmBrowser
             My.Settings.BrowserSize = Size
             My.Settings.BrowserLocation = Location
         End If
-        ' The state is saved on every close, so the form can reopen maximized while keeping the
-        ' last normal bounds.
-        My.Settings.BrowserState = WindowState
+        ' The state is saved on every close but a minimized one, so the form can reopen maximized
+        ' while keeping the last normal bounds, and never reopens minimized.
+        If Me.WindowState <> FormWindowState.Minimized Then My.Settings.BrowserState = WindowState
     End Sub
 
     Private Sub frmBrowser_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
@@ -82,9 +84,9 @@ Partial Public Class frmBrowser
         ' An unsaved Size of 0 by 0 therefore leaves the designer size in place, while 800 by 600
         ' sums to 1400 and is applied.
         If My.Settings.BrowserSize.Height + My.Settings.BrowserSize.Width <> Nothing Then Me.Size = My.Settings.BrowserSize
-        ' The same sum test applies to location, so a saved position of exactly 0,0 is not
-        ' restored and the default placement is kept.
-        If My.Settings.BrowserLocation.X + My.Settings.BrowserLocation.Y <> Nothing Then Me.Location = My.Settings.BrowserLocation
+        ' A location is compared whole, since its coordinates may be negative, so only a saved
+        ' position of exactly 0,0 is not restored and the default placement is kept.
+        If My.Settings.BrowserLocation <> Nothing Then Me.Location = My.Settings.BrowserLocation
 
         ' The state is set after Size and Location, so a window that reopens maximized still
         ' restores down to the saved normal bounds.

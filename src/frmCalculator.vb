@@ -137,7 +137,7 @@ Public Class frmCalculator
         CompactModeToolStripMenuItem.Checked = My.Settings.CalcCompactMode
         ' The same sum test as frmBrowser_Load: an unsaved 0 by 0 keeps the designer size.
         If My.Settings.CalcSize.Height + My.Settings.CalcSize.Width <> Nothing Then Me.Size = My.Settings.CalcSize
-        If My.Settings.CalcLocation.X + My.Settings.CalcLocation.Y <> Nothing Then Me.Location = My.Settings.CalcLocation
+        If My.Settings.CalcLocation <> Nothing Then Me.Location = My.Settings.CalcLocation
     End Sub
 
     Private Sub frmCalculator_FormClosed(ByVal sender As System.Object, ByVal e As System.Windows.Forms.FormClosedEventArgs) Handles Me.FormClosed

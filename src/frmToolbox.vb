@@ -39,7 +39,7 @@ Public Class frmToolbox
     Private Sub frmToolbox_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         ' The same sum test as frmBrowser_Load: an unsaved 0 by 0 keeps the designer size.
         If My.Settings.ToolboxSize.Height + My.Settings.ToolboxSize.Width <> Nothing Then Me.Size = My.Settings.ToolboxSize
-        If My.Settings.ToolboxLocation.X + My.Settings.ToolboxLocation.Y <> Nothing Then Me.Location = My.Settings.ToolboxLocation
+        If My.Settings.ToolboxLocation <> Nothing Then Me.Location = My.Settings.ToolboxLocation
     End Sub
 
     Private Sub frmToolbox_FormClosed(ByVal sender As System.Object, ByVal e As System.Windows.Forms.FormClosedEventArgs) Handles Me.FormClosed

@@ -6,6 +6,12 @@ Imports System.Runtime.Remoting.Proxies
 Public Class BrowserTests
     Inherits SuiteTest
 
+    Private ReadOnly strLinksFile As String = IO.Path.Combine(Application.StartupPath, "Links.cfg")
+
+    Public Sub New()
+        IO.File.Delete(strLinksFile)
+    End Sub
+
     Private Function fncLaunchBrowser() As frmBrowser
         fncOpenSplash().Button3.PerformClick()
         Return frm_Browser
@@ -22,8 +28,11 @@ Public Class BrowserTests
         Return lstItems
     End Function
 
-    <Fact>
-    Public Sub LinksUpdateFromTheLinksFileOnTheHost()
+    ''' <summary>
+    ''' Serves the sample links folder on a free port of this machine, as last changed at a fixed
+    ''' date, until it is stopped, and points LinksURL at it.
+    ''' </summary>
+    Private Function fncStartHost() As HttpListener
         Dim objListener As New Sockets.TcpListener(IPAddress.Loopback, 0)
         objListener.Start()
         Dim intPort As Integer = CType(objListener.LocalEndpoint, IPEndPoint).Port
@@ -32,12 +41,21 @@ Public Class BrowserTests
         objHost.Prefixes.Add("http://127.0.0.1:" & intPort & "/")
         objHost.Start()
         Threading.Tasks.Task.Run(Sub()
-                                     Dim objContext As HttpListenerContext = objHost.GetContext()
-                                     Dim bytFile() As Byte = IO.File.ReadAllBytes("links" & IO.Path.DirectorySeparatorChar & objContext.Request.Url.AbsolutePath.TrimStart("/"c))
-                                     objContext.Response.OutputStream.Write(bytFile, 0, bytFile.Length)
-                                     objContext.Response.Close()
+                                     Do
+                                         Dim objContext As HttpListenerContext = objHost.GetContext()
+                                         Dim bytFile() As Byte = IO.File.ReadAllBytes("links" & IO.Path.DirectorySeparatorChar & objContext.Request.Url.AbsolutePath.TrimStart("/"c))
+                                         objContext.Response.AddHeader("Last-Modified", "Tue, 01 Dec 2026 10:00:00 GMT")
+                                         objContext.Response.OutputStream.Write(bytFile, 0, bytFile.Length)
+                                         objContext.Response.Close()
+                                     Loop
                                  End Sub)
         GalleFen.My.MySettings.Default("LinksURL") = "http://127.0.0.1:" & intPort
+        Return objHost
+    End Function
+
+    <Fact>
+    Public Sub LinksUpdateFromTheLinksFileOnTheHost()
+        Dim objHost As HttpListener = fncStartHost()
 
         Dim objBrowser As frmBrowser = fncLaunchBrowser()
         subWaitFor(Function() objBrowser.ToolStripStatusLabel1.Text = "Finished Updating Links")
@@ -52,6 +70,37 @@ Public Class BrowserTests
         Assert.True(lstItems(142).Available)
         Assert.Equal("--", lstItems(143).Text)
         Assert.False(lstItems(143).Available)
+    End Sub
+
+    ''' <summary>
+    ''' The links file on disk is downloaded again only when the host's copy has changed, and is
+    ''' read as it is when the host can't be reached.
+    ''' </summary>
+    <Fact>
+    Public Sub LinksFileOnDiskServesUntilTheHostsCopyChanges()
+        Dim objHost As HttpListener = fncStartHost()
+        Dim objBrowser As frmBrowser = fncLaunchBrowser()
+        subWaitFor(Function() objBrowser.ToolStripStatusLabel1.Text = "Finished Updating Links")
+        objBrowser.Close()
+        IO.File.WriteAllText(strLinksFile, IO.File.ReadAllText(strLinksFile).Replace("Institutions Link 1", "Kept Link 1"))
+
+        For intRun As Integer = 1 To 2
+            If intRun = 2 Then objHost.Stop()
+            frm_SplashScreen.ShowBrowserToolStripMenuItem.PerformClick()
+            subWaitFor(Function() frm_Browser.ToolStripStatusLabel1.Text = "Finished Updating Links")
+            Assert.Equal("Kept Link 1", fncLinkItems(frm_Browser)(0).Text)
+            frm_Browser.Close()
+        Next
+    End Sub
+
+    <Fact>
+    Public Sub ProgressBarStaysWithinItsRange()
+        Dim objBrowser As frmBrowser = fncLaunchBrowser()
+        Dim objRaise As MethodInfo = GetType(WebBrowser).GetMethod("OnProgressChanged", BindingFlags.Instance Or BindingFlags.NonPublic)
+        For Each intProgress As Integer In {50, -1, 150}
+            objRaise.Invoke(objBrowser.WebBrowser1, {New WebBrowserProgressChangedEventArgs(intProgress, 100)})
+            Assert.Equal(Math.Min(Math.Max(intProgress, 0), 100), objBrowser.ToolStripStatusLabel2.Value)
+        Next
     End Sub
 
     ''' <summary>
