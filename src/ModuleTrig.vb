@@ -16,10 +16,11 @@ Module ModuleTrig
     If BottomAngle <> 0 And TopAngle <> 0 Then
       If Math.Round((TopAngle + BottomAngle), 0) <> 90 Then MsgBox("The Sum Of The Two Angles Must Equal 90 Degrees", MsgBoxStyle.Information)
     End If
+    ' An angle outside 0 to 90 degrees stops the solve before anything is written back.
+    If TopAngle > 90 Or TopAngle < 0 Then MsgBox("Invalid Angle", MsgBoxStyle.Information) : Exit Sub
+    If BottomAngle > 90 Or BottomAngle < 0 Then MsgBox("Invalid Angle", MsgBoxStyle.Information) : Exit Sub
     If BottomAngle <> 0 And TopAngle = 0 Then TopAngle = 90 - BottomAngle
     If TopAngle <> 0 And BottomAngle = 0 Then BottomAngle = 90 - TopAngle
-    If TopAngle > 90 Or TopAngle < 0 Then MsgBox("Invalid Angle", MsgBoxStyle.Information)
-    If BottomAngle > 90 Or BottomAngle < 0 Then MsgBox("Invalid Angle", MsgBoxStyle.Information)
     ' Slope is the hypotenuse, so if it is shorter than a leg there is no solution and nothing is
     ' changed.
     If (Rise <> 0 And Slope <> 0 And Slope < Rise) Or _

@@ -231,9 +231,9 @@ Public NotInheritable Class SplashScreen
 
     Private Sub ToolStripMenuItem2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripMenuItem2.Click
         Try
-            ' Any failure to open the help file is swallowed without notice.
             Process.Start(Application.StartupPath & "/GalleFen.chm")
         Catch ex As Exception
+            MessageBox.Show("Unable to open link that was clicked.")
         End Try
     End Sub
 
