@@ -16,7 +16,7 @@ Partial Class frmBrowser
     Friend WithEvents ToolStripMenuItem78 As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents Timer1 As System.Windows.Forms.Timer
     Friend WithEvents ToolStrip2 As System.Windows.Forms.ToolStrip
-    Friend WithEvents ToolStripButtonAddress As System.Windows.Forms.ToolStripTextBox
+    Friend WithEvents ToolStripTextBoxAddress As System.Windows.Forms.ToolStripTextBox
     Friend WithEvents ToolStripButtonGo As System.Windows.Forms.ToolStripButton
     Friend WithEvents PrintPreviewDialog1 As System.Windows.Forms.PrintPreviewDialog
     Friend WithEvents ToolStripSeparator3 As System.Windows.Forms.ToolStripSeparator

@@ -11,7 +11,7 @@ Partial Public Class frmBrowser
         Try
             ' The exception detail is dropped, so a malformed or empty address only produces the
             ' shared notice and the current page stays as it was.
-            WebBrowser1.Navigate(ToolStripButtonAddress.Text)
+            WebBrowser1.Navigate(ToolStripTextBoxAddress.Text)
         Catch ex As Exception
             MsgBox(strMessage, MsgBoxStyle.Information)
         End Try
@@ -23,7 +23,7 @@ Partial Public Class frmBrowser
     ''' with frames, but Url always gives the top-level address.
     ''' </summary>
     Private Sub WebBrowser1_DocumentCompleted(ByVal sender As Object, ByVal e As System.Windows.Forms.WebBrowserDocumentCompletedEventArgs) Handles WebBrowser1.DocumentCompleted
-        ToolStripButtonAddress.Text = WebBrowser1.Url.ToString
+        ToolStripTextBoxAddress.Text = WebBrowser1.Url.ToString
     End Sub
 
     Private Sub frmBrowser_Resize(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.Resize
@@ -34,11 +34,11 @@ Partial Public Class frmBrowser
         ' wide Go button gives 800 - 30 - 20 = 750.
         AddressBoxSize.Width = Me.Width - ToolStripButtonGo.Size.Width - 20
         ' The height is kept as it is, so only the width follows the window.
-        AddressBoxSize.Height = ToolStripButtonAddress.Height
-        ToolStripButtonAddress.Size = AddressBoxSize
+        AddressBoxSize.Height = ToolStripTextBoxAddress.Height
+        ToolStripTextBoxAddress.Size = AddressBoxSize
     End Sub
 
-    Private Sub ToolStripButtonAddress_KeyUp(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles ToolStripButtonAddress.KeyUp
+    Private Sub ToolStripTextBoxAddress_KeyUp(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles ToolStripTextBoxAddress.KeyUp
         ' KeyUp is used, so the navigation starts when Enter is released rather than while it is
         ' held down.
         If e.KeyCode = Keys.Enter Then

@@ -68,7 +68,7 @@ Partial Class frmBrowser
         Me.ToolStripMenuItem19 = New System.Windows.Forms.ToolStripMenuItem
         Me.ToolStripMenuItem78 = New System.Windows.Forms.ToolStripMenuItem
         Me.YourLinkHereToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem
-        Me.OtherToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem
+        Me.SoftwareVendorsToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem
         Me.ToolStripMenuItem20 = New System.Windows.Forms.ToolStripMenuItem
         Me.ToolStripMenuItem21 = New System.Windows.Forms.ToolStripMenuItem
         Me.ToolStripMenuItem22 = New System.Windows.Forms.ToolStripMenuItem
@@ -88,7 +88,7 @@ Partial Class frmBrowser
         Me.ToolStripMenuItem36 = New System.Windows.Forms.ToolStripMenuItem
         Me.ToolStripMenuItem37 = New System.Windows.Forms.ToolStripMenuItem
         Me.ToolStripMenuItem38 = New System.Windows.Forms.ToolStripMenuItem
-        Me.YourLinkeHereToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem
+        Me.YourLinkHereToolStripMenuItem2 = New System.Windows.Forms.ToolStripMenuItem
         Me.ToolStripSeparator3 = New System.Windows.Forms.ToolStripSeparator
         Me.EngineersToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem
         Me.ToolStripMenuItem79 = New System.Windows.Forms.ToolStripMenuItem
@@ -175,7 +175,7 @@ Partial Class frmBrowser
         Me.ToolStripMenuItem157 = New System.Windows.Forms.ToolStripMenuItem
         Me.ToolStripMenuItem158 = New System.Windows.Forms.ToolStripMenuItem
         Me.ToolStripSeparator4 = New System.Windows.Forms.ToolStripSeparator
-        Me.OtherToolStripMenuItem1 = New System.Windows.Forms.ToolStripMenuItem
+        Me.OtherToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem
         Me.ToolStripMenuItem39 = New System.Windows.Forms.ToolStripMenuItem
         Me.ToolStripMenuItem40 = New System.Windows.Forms.ToolStripMenuItem
         Me.ToolStripMenuItem41 = New System.Windows.Forms.ToolStripMenuItem
@@ -208,11 +208,11 @@ Partial Class frmBrowser
         Me.PageSetupToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem
         Me.StatusStrip1 = New System.Windows.Forms.StatusStrip
         Me.ToolStripStatusLabel1 = New System.Windows.Forms.ToolStripStatusLabel
-        Me.ToolStripStatusLabel2 = New System.Windows.Forms.ToolStripProgressBar
+        Me.ToolStripProgressBar1 = New System.Windows.Forms.ToolStripProgressBar
         Me.WebBrowser1 = New System.Windows.Forms.WebBrowser
         Me.Timer1 = New System.Windows.Forms.Timer(Me.components)
         Me.ToolStrip2 = New System.Windows.Forms.ToolStrip
-        Me.ToolStripButtonAddress = New System.Windows.Forms.ToolStripTextBox
+        Me.ToolStripTextBoxAddress = New System.Windows.Forms.ToolStripTextBox
         Me.ToolStripButtonGo = New System.Windows.Forms.ToolStripButton
         Me.PrintPreviewDialog1 = New System.Windows.Forms.PrintPreviewDialog
         Me.ToolStrip1.SuspendLayout()
@@ -232,7 +232,7 @@ Partial Class frmBrowser
         '
         'ToolStripButtonGoTo
         '
-        Me.ToolStripButtonGoTo.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.DorreLiacomToolStripMenuItem, Me.InstitutionsToolStripMenuItem, Me.SuppliersToolStripMenuItem, Me.OtherToolStripMenuItem, Me.ToolStripSeparator3, Me.EngineersToolStripMenuItem, Me.DetailersToolStripMenuItem, Me.FabricatorsToolStripMenuItem, Me.ErectorsToolStripMenuItem, Me.ToolStripSeparator4, Me.OtherToolStripMenuItem1})
+        Me.ToolStripButtonGoTo.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.DorreLiacomToolStripMenuItem, Me.InstitutionsToolStripMenuItem, Me.SuppliersToolStripMenuItem, Me.SoftwareVendorsToolStripMenuItem, Me.ToolStripSeparator3, Me.EngineersToolStripMenuItem, Me.DetailersToolStripMenuItem, Me.FabricatorsToolStripMenuItem, Me.ErectorsToolStripMenuItem, Me.ToolStripSeparator4, Me.OtherToolStripMenuItem})
         Me.ToolStripButtonGoTo.Image = My.Resources.Resources._16x16_world
         Me.ToolStripButtonGoTo.ImageTransparentColor = System.Drawing.Color.Magenta
         Me.ToolStripButtonGoTo.Name = "ToolStripButtonGoTo"
@@ -501,12 +501,12 @@ Partial Class frmBrowser
         Me.YourLinkHereToolStripMenuItem.Size = New System.Drawing.Size(82, 22)
         Me.YourLinkHereToolStripMenuItem.Text = "--"
         '
-        'OtherToolStripMenuItem
+        'SoftwareVendorsToolStripMenuItem
         '
-        Me.OtherToolStripMenuItem.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.ToolStripMenuItem20, Me.ToolStripMenuItem21, Me.ToolStripMenuItem22, Me.ToolStripMenuItem23, Me.ToolStripMenuItem24, Me.ToolStripMenuItem25, Me.ToolStripMenuItem26, Me.ToolStripMenuItem27, Me.ToolStripMenuItem28, Me.ToolStripMenuItem29, Me.ToolStripMenuItem30, Me.ToolStripMenuItem31, Me.ToolStripMenuItem32, Me.ToolStripMenuItem33, Me.ToolStripMenuItem34, Me.ToolStripMenuItem35, Me.ToolStripMenuItem36, Me.ToolStripMenuItem37, Me.ToolStripMenuItem38, Me.YourLinkeHereToolStripMenuItem})
-        Me.OtherToolStripMenuItem.Name = "OtherToolStripMenuItem"
-        Me.OtherToolStripMenuItem.Size = New System.Drawing.Size(160, 22)
-        Me.OtherToolStripMenuItem.Text = "Software Vendors"
+        Me.SoftwareVendorsToolStripMenuItem.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.ToolStripMenuItem20, Me.ToolStripMenuItem21, Me.ToolStripMenuItem22, Me.ToolStripMenuItem23, Me.ToolStripMenuItem24, Me.ToolStripMenuItem25, Me.ToolStripMenuItem26, Me.ToolStripMenuItem27, Me.ToolStripMenuItem28, Me.ToolStripMenuItem29, Me.ToolStripMenuItem30, Me.ToolStripMenuItem31, Me.ToolStripMenuItem32, Me.ToolStripMenuItem33, Me.ToolStripMenuItem34, Me.ToolStripMenuItem35, Me.ToolStripMenuItem36, Me.ToolStripMenuItem37, Me.ToolStripMenuItem38, Me.YourLinkHereToolStripMenuItem2})
+        Me.SoftwareVendorsToolStripMenuItem.Name = "SoftwareVendorsToolStripMenuItem"
+        Me.SoftwareVendorsToolStripMenuItem.Size = New System.Drawing.Size(160, 22)
+        Me.SoftwareVendorsToolStripMenuItem.Text = "Software Vendors"
         '
         'ToolStripMenuItem20
         '
@@ -622,11 +622,11 @@ Partial Class frmBrowser
         Me.ToolStripMenuItem38.Size = New System.Drawing.Size(82, 22)
         Me.ToolStripMenuItem38.Text = "--"
         '
-        'YourLinkeHereToolStripMenuItem
+        'YourLinkHereToolStripMenuItem2
         '
-        Me.YourLinkeHereToolStripMenuItem.Name = "YourLinkeHereToolStripMenuItem"
-        Me.YourLinkeHereToolStripMenuItem.Size = New System.Drawing.Size(82, 22)
-        Me.YourLinkeHereToolStripMenuItem.Text = "--"
+        Me.YourLinkHereToolStripMenuItem2.Name = "YourLinkHereToolStripMenuItem2"
+        Me.YourLinkHereToolStripMenuItem2.Size = New System.Drawing.Size(82, 22)
+        Me.YourLinkHereToolStripMenuItem2.Text = "--"
         '
         'ToolStripSeparator3
         '
@@ -1146,12 +1146,12 @@ Partial Class frmBrowser
         Me.ToolStripSeparator4.Name = "ToolStripSeparator4"
         Me.ToolStripSeparator4.Size = New System.Drawing.Size(157, 6)
         '
-        'OtherToolStripMenuItem1
+        'OtherToolStripMenuItem
         '
-        Me.OtherToolStripMenuItem1.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.ToolStripMenuItem39, Me.ToolStripMenuItem40, Me.ToolStripMenuItem41, Me.ToolStripMenuItem42, Me.ToolStripMenuItem43, Me.ToolStripMenuItem44, Me.ToolStripMenuItem45, Me.ToolStripMenuItem46, Me.ToolStripMenuItem47, Me.ToolStripMenuItem48, Me.ToolStripMenuItem49, Me.ToolStripMenuItem50, Me.ToolStripMenuItem51, Me.ToolStripMenuItem52, Me.ToolStripMenuItem53, Me.ToolStripMenuItem54, Me.ToolStripMenuItem55, Me.ToolStripMenuItem56, Me.ToolStripMenuItem57, Me.ToolStripMenuItem58})
-        Me.OtherToolStripMenuItem1.Name = "OtherToolStripMenuItem1"
-        Me.OtherToolStripMenuItem1.Size = New System.Drawing.Size(160, 22)
-        Me.OtherToolStripMenuItem1.Text = "Other"
+        Me.OtherToolStripMenuItem.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.ToolStripMenuItem39, Me.ToolStripMenuItem40, Me.ToolStripMenuItem41, Me.ToolStripMenuItem42, Me.ToolStripMenuItem43, Me.ToolStripMenuItem44, Me.ToolStripMenuItem45, Me.ToolStripMenuItem46, Me.ToolStripMenuItem47, Me.ToolStripMenuItem48, Me.ToolStripMenuItem49, Me.ToolStripMenuItem50, Me.ToolStripMenuItem51, Me.ToolStripMenuItem52, Me.ToolStripMenuItem53, Me.ToolStripMenuItem54, Me.ToolStripMenuItem55, Me.ToolStripMenuItem56, Me.ToolStripMenuItem57, Me.ToolStripMenuItem58})
+        Me.OtherToolStripMenuItem.Name = "OtherToolStripMenuItem"
+        Me.OtherToolStripMenuItem.Size = New System.Drawing.Size(160, 22)
+        Me.OtherToolStripMenuItem.Text = "Other"
         '
         'ToolStripMenuItem39
         '
@@ -1343,7 +1343,7 @@ Partial Class frmBrowser
         '
         'StatusStrip1
         '
-        Me.StatusStrip1.Items.AddRange(New System.Windows.Forms.ToolStripItem() {Me.ToolStripStatusLabel1, Me.ToolStripStatusLabel2})
+        Me.StatusStrip1.Items.AddRange(New System.Windows.Forms.ToolStripItem() {Me.ToolStripStatusLabel1, Me.ToolStripProgressBar1})
         Me.StatusStrip1.Location = New System.Drawing.Point(0, 421)
         Me.StatusStrip1.Name = "StatusStrip1"
         Me.StatusStrip1.Size = New System.Drawing.Size(587, 23)
@@ -1358,10 +1358,10 @@ Partial Class frmBrowser
         Me.ToolStripStatusLabel1.Text = "DorreLia.com Suite"
         Me.ToolStripStatusLabel1.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
         '
-        'ToolStripStatusLabel2
+        'ToolStripProgressBar1
         '
-        Me.ToolStripStatusLabel2.Name = "ToolStripStatusLabel2"
-        Me.ToolStripStatusLabel2.Size = New System.Drawing.Size(111, 17)
+        Me.ToolStripProgressBar1.Name = "ToolStripProgressBar1"
+        Me.ToolStripProgressBar1.Size = New System.Drawing.Size(111, 17)
         '
         'WebBrowser1
         '
@@ -1377,7 +1377,7 @@ Partial Class frmBrowser
         '
         Me.ToolStrip2.AutoSize = False
         Me.ToolStrip2.GripStyle = System.Windows.Forms.ToolStripGripStyle.Hidden
-        Me.ToolStrip2.Items.AddRange(New System.Windows.Forms.ToolStripItem() {Me.ToolStripButtonAddress, Me.ToolStripButtonGo})
+        Me.ToolStrip2.Items.AddRange(New System.Windows.Forms.ToolStripItem() {Me.ToolStripTextBoxAddress, Me.ToolStripButtonGo})
         Me.ToolStrip2.Location = New System.Drawing.Point(0, 25)
         Me.ToolStrip2.Name = "ToolStrip2"
         Me.ToolStrip2.Padding = New System.Windows.Forms.Padding(2, 0, 1, 0)
@@ -1386,13 +1386,13 @@ Partial Class frmBrowser
         Me.ToolStrip2.TabIndex = 3
         Me.ToolStrip2.Text = "ToolStrip2"
         '
-        'ToolStripButtonAddress
+        'ToolStripTextBoxAddress
         '
-        Me.ToolStripButtonAddress.AutoCompleteMode = System.Windows.Forms.AutoCompleteMode.SuggestAppend
-        Me.ToolStripButtonAddress.AutoCompleteSource = System.Windows.Forms.AutoCompleteSource.HistoryList
-        Me.ToolStripButtonAddress.HideSelection = False
-        Me.ToolStripButtonAddress.Name = "ToolStripButtonAddress"
-        Me.ToolStripButtonAddress.Size = New System.Drawing.Size(300, 32)
+        Me.ToolStripTextBoxAddress.AutoCompleteMode = System.Windows.Forms.AutoCompleteMode.SuggestAppend
+        Me.ToolStripTextBoxAddress.AutoCompleteSource = System.Windows.Forms.AutoCompleteSource.HistoryList
+        Me.ToolStripTextBoxAddress.HideSelection = False
+        Me.ToolStripTextBoxAddress.Name = "ToolStripTextBoxAddress"
+        Me.ToolStripTextBoxAddress.Size = New System.Drawing.Size(300, 32)
         '
         'ToolStripButtonGo
         '

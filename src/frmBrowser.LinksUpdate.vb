@@ -266,7 +266,7 @@ Partial Public Class frmBrowser
             My.Settings.SuppURL20 = arrText(1)
             TextLine = objReader.ReadLine()
             TextLine = objReader.ReadLine()
-            OtherToolStripMenuItem.Text = TextLine
+            SoftwareVendorsToolStripMenuItem.Text = TextLine
             TextLine = objReader.ReadLine()
             arrText = Nothing
             arrText = Split(TextLine, ",")
@@ -365,11 +365,11 @@ Partial Public Class frmBrowser
             TextLine = objReader.ReadLine()
             arrText = Nothing
             arrText = Split(TextLine, ",")
-            YourLinkeHereToolStripMenuItem.Text = arrText(0)
+            YourLinkHereToolStripMenuItem2.Text = arrText(0)
             My.Settings.SoftURL20 = arrText(1)
             TextLine = objReader.ReadLine()
             TextLine = objReader.ReadLine()
-            OtherToolStripMenuItem1.Text = TextLine
+            OtherToolStripMenuItem.Text = TextLine
             TextLine = objReader.ReadLine()
             arrText = Nothing
             arrText = Split(TextLine, ",")
@@ -900,12 +900,12 @@ Partial Public Class frmBrowser
                 TT.Visible = False
             End If
         Next
-        For Each TT As Object In OtherToolStripMenuItem.DropDownItems
+        For Each TT As Object In SoftwareVendorsToolStripMenuItem.DropDownItems
             If TT.Text = "--" Then
                 TT.Visible = False
             End If
         Next
-        For Each TT As Object In OtherToolStripMenuItem1.DropDownItems
+        For Each TT As Object In OtherToolStripMenuItem.DropDownItems
             If TT.Text = "--" Then
                 TT.Visible = False
             End If

@@ -9,7 +9,7 @@ Imports Microsoft.Win32
 Partial Public Class frmBrowser
     Inherits System.Windows.Forms.Form
 
-#Region "'Right Click Menu'"
+#Region "Other Links"
 
     ''' <summary>
     ''' Menu items 46 to 58 map one to one onto settings OthrURL8 to OthrURL20, an offset of 38

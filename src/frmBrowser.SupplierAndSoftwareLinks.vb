@@ -442,7 +442,7 @@ Partial Public Class frmBrowser
 
     ''' <summary>
     ''' Item 38 opens SoftURL19, the highest software index reached through the numbered items.
-    ''' SoftURL20 is reached only through YourLinkeHereToolStripMenuItem.
+    ''' SoftURL20 is reached only through YourLinkHereToolStripMenuItem2.
     ''' </summary>
     Private Sub ToolStripMenuItem38_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripMenuItem38.Click
         Try
@@ -454,10 +454,9 @@ Partial Public Class frmBrowser
     End Sub
 
     ''' <summary>
-    ''' The handler name is spelled YourLinkeHere and must match the menu item as written. It opens
-    ''' SoftURL20, the last software link.
+    ''' YourLinkHereToolStripMenuItem2 opens SoftURL20, the last software link.
     ''' </summary>
-    Private Sub YourLinkeHereToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles YourLinkeHereToolStripMenuItem.Click
+    Private Sub YourLinkHereToolStripMenuItem2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles YourLinkHereToolStripMenuItem2.Click
         Try
             WebBrowser1.Navigate(My.Settings.SoftURL20)
         Catch ex As Exception

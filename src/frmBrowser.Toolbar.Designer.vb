@@ -5,7 +5,7 @@ Partial Class frmBrowser
     Friend WithEvents ToolStripButtonRefresh As System.Windows.Forms.ToolStripButton
     Friend WithEvents StatusStrip1 As System.Windows.Forms.StatusStrip
     Friend WithEvents ToolStripStatusLabel1 As System.Windows.Forms.ToolStripStatusLabel
-    Friend WithEvents ToolStripStatusLabel2 As System.Windows.Forms.ToolStripProgressBar
+    Friend WithEvents ToolStripProgressBar1 As System.Windows.Forms.ToolStripProgressBar
     Friend WithEvents WebBrowser1 As System.Windows.Forms.WebBrowser
     Friend WithEvents ToolStripSeparator1 As System.Windows.Forms.ToolStripSeparator
     Friend WithEvents ToolStripButtonBack As System.Windows.Forms.ToolStripButton
@@ -33,8 +33,8 @@ Partial Class frmBrowser
     Friend WithEvents ToolStripMenuItem15 As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents ToolStripMenuItem16 As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents ToolStripMenuItem17 As System.Windows.Forms.ToolStripMenuItem
-    Friend WithEvents OtherToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
-    Friend WithEvents YourLinkeHereToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents SoftwareVendorsToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents YourLinkHereToolStripMenuItem2 As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents ToolStripMenuItem18 As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents ToolStripMenuItem19 As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents ToolStripMenuItem20 As System.Windows.Forms.ToolStripMenuItem
@@ -83,5 +83,5 @@ Partial Class frmBrowser
     Friend WithEvents ToolStripMenuItem63 As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents ToolStripMenuItem64 As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents ToolStripMenuItem65 As System.Windows.Forms.ToolStripMenuItem
-    Friend WithEvents OtherToolStripMenuItem1 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents OtherToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
 End Class

@@ -58,8 +58,8 @@ Partial Public Class frmBrowser
         ' Long values narrowed by CInt, which throws if a count exceeds the Integer range. The
         ' control reports -1, or more than the maximum, once a page has loaded, so Value is kept
         ' within the range.
-        ToolStripStatusLabel2.Maximum = CInt(e.MaximumProgress)
-        ToolStripStatusLabel2.Value = Math.Min(Math.Max(CInt(e.CurrentProgress), 0), ToolStripStatusLabel2.Maximum)
+        ToolStripProgressBar1.Maximum = CInt(e.MaximumProgress)
+        ToolStripProgressBar1.Value = Math.Min(Math.Max(CInt(e.CurrentProgress), 0), ToolStripProgressBar1.Maximum)
     End Sub
 
     Private Sub WebBrowser1_StatusTextChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles WebBrowser1.StatusTextChanged

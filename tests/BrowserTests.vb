@@ -22,7 +22,7 @@ Public Class BrowserTests
     ''' </summary>
     Private Function fncLinkItems(ByVal objBrowser As frmBrowser) As List(Of ToolStripItem)
         Dim lstItems As New List(Of ToolStripItem)
-        For Each objGroup As ToolStripMenuItem In {objBrowser.InstitutionsToolStripMenuItem, objBrowser.SuppliersToolStripMenuItem, objBrowser.OtherToolStripMenuItem, objBrowser.OtherToolStripMenuItem1, objBrowser.EngineersToolStripMenuItem, objBrowser.DetailersToolStripMenuItem, objBrowser.FabricatorsToolStripMenuItem, objBrowser.ErectorsToolStripMenuItem}
+        For Each objGroup As ToolStripMenuItem In {objBrowser.InstitutionsToolStripMenuItem, objBrowser.SuppliersToolStripMenuItem, objBrowser.SoftwareVendorsToolStripMenuItem, objBrowser.OtherToolStripMenuItem, objBrowser.EngineersToolStripMenuItem, objBrowser.DetailersToolStripMenuItem, objBrowser.FabricatorsToolStripMenuItem, objBrowser.ErectorsToolStripMenuItem}
             lstItems.AddRange(objGroup.DropDownItems.Cast(Of ToolStripItem)())
         Next
         Return lstItems
@@ -62,7 +62,7 @@ Public Class BrowserTests
         objHost.Stop()
 
         Dim lstItems As List(Of ToolStripItem) = fncLinkItems(objBrowser)
-        Assert.Equal("Software Vendors", objBrowser.OtherToolStripMenuItem.Text)
+        Assert.Equal("Software Vendors", objBrowser.SoftwareVendorsToolStripMenuItem.Text)
         Assert.Equal("Institutions Link 1", lstItems(0).Text)
         Assert.Equal("Erectors Link 3", lstItems(142).Text)
         Assert.Equal("http://www.example.org/inst/1", GalleFen.My.MySettings.Default.InstURL1)
@@ -99,7 +99,7 @@ Public Class BrowserTests
         Dim objRaise As MethodInfo = GetType(WebBrowser).GetMethod("OnProgressChanged", BindingFlags.Instance Or BindingFlags.NonPublic)
         For Each intProgress As Integer In {50, -1, 150}
             objRaise.Invoke(objBrowser.WebBrowser1, {New WebBrowserProgressChangedEventArgs(intProgress, 100)})
-            Assert.Equal(Math.Min(Math.Max(intProgress, 0), 100), objBrowser.ToolStripStatusLabel2.Value)
+            Assert.Equal(Math.Min(Math.Max(intProgress, 0), 100), objBrowser.ToolStripProgressBar1.Value)
         Next
     End Sub
 
