@@ -41,7 +41,7 @@ Partial Class SplashScreen
         Me.ShowCalculatorToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem
         Me.ShowToolboxToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem
         Me.ShowBrowserToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem
-        Me.ToolStripMenuItem1 = New System.Windows.Forms.ToolStripMenuItem
+        Me.ShowTimelogToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem
         Me.ToolStripSeparator2 = New System.Windows.Forms.ToolStripSeparator
         Me.AboutDorreLiacomSuiteToolStripMenuItem1 = New System.Windows.Forms.ToolStripMenuItem
         Me.DonateToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem
@@ -49,8 +49,8 @@ Partial Class SplashScreen
         Me.SettingsToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem
         Me.ResetCalculatorSizeAndLocationToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem
         Me.ResetToolboxSizeAndLocationToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem
-        Me.ResetCalculatorSizeAndLocationToolStripMenuItem1 = New System.Windows.Forms.ToolStripMenuItem
-        Me.ToolStripMenuItem2 = New System.Windows.Forms.ToolStripMenuItem
+        Me.ResetBrowserSizeAndLocationToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem
+        Me.HelpToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem
         Me.ExitToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem
         Me.AboutDorreLiacomSuiteToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem
         Me.PictureBox1 = New System.Windows.Forms.PictureBox
@@ -168,7 +168,7 @@ Partial Class SplashScreen
         '
         'ContextMenuStrip1
         '
-        Me.ContextMenuStrip1.Items.AddRange(New System.Windows.Forms.ToolStripItem() {Me.DorreLiacomHomeToolStripMenuItem, Me.GalleFenUserForumToolStripMenuItem, Me.ToolStripSeparator1, Me.ShowCalculatorToolStripMenuItem, Me.ShowToolboxToolStripMenuItem, Me.ShowBrowserToolStripMenuItem, Me.ToolStripMenuItem1, Me.ToolStripSeparator2, Me.AboutDorreLiacomSuiteToolStripMenuItem1, Me.DonateToolStripMenuItem, Me.RegisterToolStripMenuItem, Me.SettingsToolStripMenuItem, Me.SupportRequestToolStripMenuItem, Me.ToolStripMenuItem2, Me.ExitToolStripMenuItem})
+        Me.ContextMenuStrip1.Items.AddRange(New System.Windows.Forms.ToolStripItem() {Me.DorreLiacomHomeToolStripMenuItem, Me.GalleFenUserForumToolStripMenuItem, Me.ToolStripSeparator1, Me.ShowCalculatorToolStripMenuItem, Me.ShowToolboxToolStripMenuItem, Me.ShowBrowserToolStripMenuItem, Me.ShowTimelogToolStripMenuItem, Me.ToolStripSeparator2, Me.AboutDorreLiacomSuiteToolStripMenuItem1, Me.DonateToolStripMenuItem, Me.RegisterToolStripMenuItem, Me.SettingsToolStripMenuItem, Me.SupportRequestToolStripMenuItem, Me.HelpToolStripMenuItem, Me.ExitToolStripMenuItem})
         Me.ContextMenuStrip1.Name = "ContextMenuStrip1"
         Me.ContextMenuStrip1.Size = New System.Drawing.Size(203, 324)
         '
@@ -209,12 +209,12 @@ Partial Class SplashScreen
         Me.ShowBrowserToolStripMenuItem.Size = New System.Drawing.Size(202, 22)
         Me.ShowBrowserToolStripMenuItem.Text = "Show Resource Browser"
         '
-        'ToolStripMenuItem1
+        'ShowTimelogToolStripMenuItem
         '
-        Me.ToolStripMenuItem1.Name = "ToolStripMenuItem1"
-        Me.ToolStripMenuItem1.Size = New System.Drawing.Size(202, 22)
-        Me.ToolStripMenuItem1.Text = "Show Timelog"
-        Me.ToolStripMenuItem1.Visible = False
+        Me.ShowTimelogToolStripMenuItem.Name = "ShowTimelogToolStripMenuItem"
+        Me.ShowTimelogToolStripMenuItem.Size = New System.Drawing.Size(202, 22)
+        Me.ShowTimelogToolStripMenuItem.Text = "Show Timelog"
+        Me.ShowTimelogToolStripMenuItem.Visible = False
         '
         'ToolStripSeparator2
         '
@@ -242,7 +242,7 @@ Partial Class SplashScreen
         '
         'SettingsToolStripMenuItem
         '
-        Me.SettingsToolStripMenuItem.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.ResetCalculatorSizeAndLocationToolStripMenuItem, Me.ResetToolboxSizeAndLocationToolStripMenuItem, Me.ResetCalculatorSizeAndLocationToolStripMenuItem1})
+        Me.SettingsToolStripMenuItem.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.ResetCalculatorSizeAndLocationToolStripMenuItem, Me.ResetToolboxSizeAndLocationToolStripMenuItem, Me.ResetBrowserSizeAndLocationToolStripMenuItem})
         Me.SettingsToolStripMenuItem.Image = My.Resources.Resources._16x16_models
         Me.SettingsToolStripMenuItem.ImageTransparentColor = System.Drawing.Color.Magenta
         Me.SettingsToolStripMenuItem.Name = "SettingsToolStripMenuItem"
@@ -261,20 +261,20 @@ Partial Class SplashScreen
         Me.ResetToolboxSizeAndLocationToolStripMenuItem.Size = New System.Drawing.Size(239, 22)
         Me.ResetToolboxSizeAndLocationToolStripMenuItem.Text = "Reset Toolbox Size and Location"
         '
-        'ResetCalculatorSizeAndLocationToolStripMenuItem1
+        'ResetBrowserSizeAndLocationToolStripMenuItem
         '
-        Me.ResetCalculatorSizeAndLocationToolStripMenuItem1.Name = "ResetCalculatorSizeAndLocationToolStripMenuItem1"
-        Me.ResetCalculatorSizeAndLocationToolStripMenuItem1.Size = New System.Drawing.Size(239, 22)
-        Me.ResetCalculatorSizeAndLocationToolStripMenuItem1.Text = "Reset Browser Size and Location"
+        Me.ResetBrowserSizeAndLocationToolStripMenuItem.Name = "ResetBrowserSizeAndLocationToolStripMenuItem"
+        Me.ResetBrowserSizeAndLocationToolStripMenuItem.Size = New System.Drawing.Size(239, 22)
+        Me.ResetBrowserSizeAndLocationToolStripMenuItem.Text = "Reset Browser Size and Location"
         '
-        'ToolStripMenuItem2
+        'HelpToolStripMenuItem
         '
-        Me.ToolStripMenuItem2.Image = My.Resources.Resources._24x24_help
-        Me.ToolStripMenuItem2.ImageTransparentColor = System.Drawing.Color.Magenta
-        Me.ToolStripMenuItem2.Name = "ToolStripMenuItem2"
-        Me.ToolStripMenuItem2.Size = New System.Drawing.Size(202, 22)
-        Me.ToolStripMenuItem2.Text = "Help"
-        Me.ToolStripMenuItem2.Visible = False
+        Me.HelpToolStripMenuItem.Image = My.Resources.Resources._24x24_help
+        Me.HelpToolStripMenuItem.ImageTransparentColor = System.Drawing.Color.Magenta
+        Me.HelpToolStripMenuItem.Name = "HelpToolStripMenuItem"
+        Me.HelpToolStripMenuItem.Size = New System.Drawing.Size(202, 22)
+        Me.HelpToolStripMenuItem.Text = "Help"
+        Me.HelpToolStripMenuItem.Visible = False
         '
         'ExitToolStripMenuItem
         '
@@ -350,15 +350,15 @@ Partial Class SplashScreen
     Friend WithEvents RegisterToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents ExitToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents AboutDorreLiacomSuiteToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
-    Friend WithEvents ToolStripMenuItem1 As System.Windows.Forms.ToolStripMenuItem
-    Friend WithEvents ToolStripMenuItem2 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ShowTimelogToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents HelpToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents DonateToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents ButtonDonate As System.Windows.Forms.Button
     Friend WithEvents GalleFenUserForumToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents SettingsToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents ResetCalculatorSizeAndLocationToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents ResetToolboxSizeAndLocationToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
-    Friend WithEvents ResetCalculatorSizeAndLocationToolStripMenuItem1 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ResetBrowserSizeAndLocationToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents SupportRequestToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
 
 End Class

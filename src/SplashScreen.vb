@@ -146,7 +146,7 @@ Public NotInheritable Class SplashScreen
     End Sub
 
     ''' <summary>
-    ''' Open the Fundtions Toolbox
+    ''' Open the Functions Toolbox
     ''' </summary>
     ''' <param name="sender"></param>
     ''' <param name="e"></param>
@@ -172,11 +172,11 @@ Public NotInheritable Class SplashScreen
     End Sub
 
     ''' <summary>
-    ''' Open the Timer / Clock / Stop-Watch / Alarm
+    ''' Open the Time Log
     ''' </summary>
     ''' <param name="sender"></param>
     ''' <param name="e"></param>
-    Private Sub ToolStripMenuItem1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripMenuItem1.Click
+    Private Sub ShowTimelogToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ShowTimelogToolStripMenuItem.Click
         If frm_TimeLog Is Nothing Then
             frm_TimeLog = New frmTimelog
         End If
@@ -206,7 +206,6 @@ Public NotInheritable Class SplashScreen
         Me.Close()
     End Sub
 
-    Private i As Integer
     ''' <summary>
     ''' Timer1 is enabled in the designer with a 1000 ms interval. Stopping it first makes this run
     ''' once, about a second after the form is created, so the splash image shows alone until then.
@@ -229,7 +228,7 @@ Public NotInheritable Class SplashScreen
         End If
     End Sub
 
-    Private Sub ToolStripMenuItem2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripMenuItem2.Click
+    Private Sub HelpToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles HelpToolStripMenuItem.Click
         Try
             Process.Start(Application.StartupPath & "/GalleFen.chm")
         Catch ex As Exception
@@ -291,10 +290,9 @@ Public NotInheritable Class SplashScreen
         frm_Toolbox.Show()
     End Sub
     ''' <summary>
-    ''' Despite its name, this resets the browser. It also stores a Normal window state alongside
-    ''' the zeroed size and location.
+    ''' Besides the zeroed size and location, this stores a Normal window state for the browser.
     ''' </summary>
-    Private Sub ResetCalculatorSizeAndLocationToolStripMenuItem1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ResetCalculatorSizeAndLocationToolStripMenuItem1.Click
+    Private Sub ResetBrowserSizeAndLocationToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ResetBrowserSizeAndLocationToolStripMenuItem.Click
         If frm_Browser IsNot Nothing Then
             frm_Browser.Close()
         End If

@@ -64,7 +64,7 @@ Partial Public Class frmBrowser
     End Sub
 
     ''' <summary>
-    ''' YourLinkHereToolStripMenuItem1 belongs to the installation group and opens InstURL20.
+    ''' YourLinkHereToolStripMenuItem1 belongs to the institutions group and opens InstURL20.
     ''' YourLinkHereToolStripMenuItem, without the 1, opens SuppURL20.
     ''' </summary>
     Private Sub YourLinkHereToolStripMenuItem1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles YourLinkHereToolStripMenuItem1.Click

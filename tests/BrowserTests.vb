@@ -191,7 +191,7 @@ Public Class BrowserTests
         frm_Browser.WindowState = FormWindowState.Minimized
         frm_Browser.Close()
 
-        frm_SplashScreen.ResetCalculatorSizeAndLocationToolStripMenuItem1.PerformClick()
+        frm_SplashScreen.ResetBrowserSizeAndLocationToolStripMenuItem.PerformClick()
         Assert.Equal(FormWindowState.Normal, frm_Browser.WindowState)
         Assert.Equal(objDesignerSize, frm_Browser.ClientSize)
     End Sub

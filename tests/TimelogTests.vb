@@ -12,7 +12,7 @@ Public Class TimelogTests
 
     Private Function fncOpenTimelog() As frmTimelog
         Dim objSplash As New SplashScreen
-        objSplash.ToolStripMenuItem1.PerformClick()
+        objSplash.ShowTimelogToolStripMenuItem.PerformClick()
         Return frm_TimeLog
     End Function
 
