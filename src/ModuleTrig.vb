@@ -9,9 +9,9 @@ Module ModuleTrig
     ' Solves a right triangle in place through the ByRef arguments. A zero in any argument means
     ' unknown, so a true zero cannot be entered. TopAngle lies opposite Run, BottomAngle lies
     ' opposite Rise, and Slope is the hypotenuse.
-    Dim Radians As Double
-    Dim Radians2 As Double
-    Dim Angle As Double
+    Dim TopRadians As Double
+    Dim BottomRadians As Double
+    Dim Sine As Double
     ' This only warns, and solving still goes on with both angles as given.
     If BottomAngle <> 0 And TopAngle <> 0 Then
       If Math.Round((TopAngle + BottomAngle), 0) <> 90 Then MsgBox("The Sum Of The Two Angles Must Equal 90 Degrees", MsgBoxStyle.Information)
@@ -34,71 +34,71 @@ Module ModuleTrig
       Dim OldTopAngle As Double = TopAngle
       Dim OldBottomAngle As Double = BottomAngle
 
-      If TopAngle <> 0 Then Radians = TopAngle * Math.PI / 180
-      If BottomAngle <> 0 Then Radians2 = BottomAngle * Math.PI / 180
+      If TopAngle <> 0 Then TopRadians = TopAngle * Math.PI / 180
+      If BottomAngle <> 0 Then BottomRadians = BottomAngle * Math.PI / 180
 
       ' Each block fills only a value that is still zero, so later blocks can use values found
       ' earlier in the same pass.
-      If (Radians2 <> 0 And Rise <> 0) Or (Slope <> 0 And Radians2 <> 0) Then
-        If Rise = 0 And Slope <> 0 And Radians2 <> 0 Then Rise = Slope * Math.Sin(Radians2)
-        If Slope = 0 And Rise <> 0 And Radians2 <> 0 Then Slope = Rise / Math.Sin(Radians2)
+      If (BottomRadians <> 0 And Rise <> 0) Or (Slope <> 0 And BottomRadians <> 0) Then
+        If Rise = 0 And Slope <> 0 And BottomRadians <> 0 Then Rise = Slope * Math.Sin(BottomRadians)
+        If Slope = 0 And Rise <> 0 And BottomRadians <> 0 Then Slope = Rise / Math.Sin(BottomRadians)
       End If
 
-      If (Radians <> 0 And Run <> 0) Or (Slope <> 0 And Radians <> 0) Then
-        If Run = 0 And Slope <> 0 And Radians <> 0 Then Run = Slope * Math.Sin(Radians)
-        If Slope = 0 And Run <> 0 And Radians <> 0 Then Slope = Run / Math.Sin(Radians)
+      If (TopRadians <> 0 And Run <> 0) Or (Slope <> 0 And TopRadians <> 0) Then
+        If Run = 0 And Slope <> 0 And TopRadians <> 0 Then Run = Slope * Math.Sin(TopRadians)
+        If Slope = 0 And Run <> 0 And TopRadians <> 0 Then Slope = Run / Math.Sin(TopRadians)
       End If
 
-      If (Radians2 <> 0 And Run <> 0) Or (Slope <> 0 And Radians2 <> 0) Then
-        If Run = 0 And Slope <> 0 And Radians2 <> 0 Then Run = Slope * Math.Cos(Radians2)
-        If Slope = 0 And Run <> 0 And Radians2 <> 0 Then Slope = Run / Math.Cos(Radians2)
+      If (BottomRadians <> 0 And Run <> 0) Or (Slope <> 0 And BottomRadians <> 0) Then
+        If Run = 0 And Slope <> 0 And BottomRadians <> 0 Then Run = Slope * Math.Cos(BottomRadians)
+        If Slope = 0 And Run <> 0 And BottomRadians <> 0 Then Slope = Run / Math.Cos(BottomRadians)
       End If
 
-      If (Radians <> 0 And Rise <> 0) Or (Slope <> 0 And Radians <> 0) Then
-        If Rise = 0 And Slope <> 0 And Radians <> 0 Then Rise = Slope * Math.Cos(Radians)
-        If Slope = 0 And Rise <> 0 And Radians <> 0 Then Slope = Rise / Math.Cos(Radians)
+      If (TopRadians <> 0 And Rise <> 0) Or (Slope <> 0 And TopRadians <> 0) Then
+        If Rise = 0 And Slope <> 0 And TopRadians <> 0 Then Rise = Slope * Math.Cos(TopRadians)
+        If Slope = 0 And Rise <> 0 And TopRadians <> 0 Then Slope = Rise / Math.Cos(TopRadians)
       End If
 
-      If (Radians <> 0 And Run <> 0) Or (Radians <> 0 And Rise <> 0) Then
-        If Run = 0 And Rise <> 0 And Radians <> 0 Then Run = Rise * Math.Tan(Radians)
-        If Rise = 0 And Run <> 0 And Radians <> 0 Then Rise = Run / Math.Tan(Radians)
+      If (TopRadians <> 0 And Run <> 0) Or (TopRadians <> 0 And Rise <> 0) Then
+        If Run = 0 And Rise <> 0 And TopRadians <> 0 Then Run = Rise * Math.Tan(TopRadians)
+        If Rise = 0 And Run <> 0 And TopRadians <> 0 Then Rise = Run / Math.Tan(TopRadians)
       End If
 
-      If (Radians2 <> 0 And Run <> 0) Or (Radians2 <> 0 And Rise <> 0) Then
-        If Rise = 0 And Run <> 0 And Radians2 <> 0 Then Rise = Run * Math.Tan(Radians2)
-        If Run = 0 And Rise <> 0 And Radians2 <> 0 Then Run = Rise / Math.Tan(Radians2)
+      If (BottomRadians <> 0 And Run <> 0) Or (BottomRadians <> 0 And Rise <> 0) Then
+        If Rise = 0 And Run <> 0 And BottomRadians <> 0 Then Rise = Run * Math.Tan(BottomRadians)
+        If Run = 0 And Rise <> 0 And BottomRadians <> 0 Then Run = Rise / Math.Tan(BottomRadians)
       End If
 
-      If Radians = 0 And Run <> 0 And Rise <> 0 Then
+      If TopRadians = 0 And Run <> 0 And Rise <> 0 Then
         ' Run 3 and Rise 4 give Atan(0.75), about 36.87 degrees.
-        If Run <> 0 And Rise <> 0 And Radians = 0 Then Radians = Math.Atan(Run / Rise)
-        TopAngle = Radians * 180 / Math.PI
+        If Run <> 0 And Rise <> 0 And TopRadians = 0 Then TopRadians = Math.Atan(Run / Rise)
+        TopAngle = TopRadians * 180 / Math.PI
       End If
 
-      If Radians2 = 0 And Run <> 0 And Rise <> 0 Then
-        If Rise <> 0 And Run <> 0 And Radians2 = 0 Then Radians2 = Math.Atan(Rise / Run)
-        BottomAngle = Radians2 * 180 / Math.PI
+      If BottomRadians = 0 And Run <> 0 And Rise <> 0 Then
+        If Rise <> 0 And Run <> 0 And BottomRadians = 0 Then BottomRadians = Math.Atan(Rise / Run)
+        BottomAngle = BottomRadians * 180 / Math.PI
       End If
 
-      If Radians = 0 And Run <> 0 And Slope <> 0 Then
-        Angle = Run / Slope
+      If TopRadians = 0 And Run <> 0 And Slope <> 0 Then
+        Sine = Run / Slope
         ' This is the arcsine written as Atan(x / Sqrt(1 - x²)). Run 3 and Slope 5 give 0.6 / 0.8,
         ' about 36.87 degrees.
-        Radians = Math.Atan(Angle / Math.Sqrt(-Angle * Angle + 1))
-        TopAngle = Radians * 180 / Math.PI
+        TopRadians = Math.Atan(Sine / Math.Sqrt(-Sine * Sine + 1))
+        TopAngle = TopRadians * 180 / Math.PI
       End If
 
-      If Radians2 = 0 And Rise <> 0 And Slope <> 0 Then
-        Angle = Rise / Slope
-        Radians2 = Math.Atan(Angle / Math.Sqrt(-Angle * Angle + 1))
-        BottomAngle = Radians2 * 180 / Math.PI
+      If BottomRadians = 0 And Rise <> 0 And Slope <> 0 Then
+        Sine = Rise / Slope
+        BottomRadians = Math.Atan(Sine / Math.Sqrt(-Sine * Sine + 1))
+        BottomAngle = BottomRadians * 180 / Math.PI
       End If
 
       Dim Changed As Boolean = Run <> OldRun Or Rise <> OldRise Or Slope <> OldSlope Or _
                                TopAngle <> OldTopAngle Or BottomAngle <> OldBottomAngle
       ' This repeats while a value is still unknown and the last pass changed something. When
       ' nothing new can be derived, Changed is False and the recursion ends.
-      If (Run = 0 Or Rise = 0 Or Slope = 0 Or Radians = 0 Or Radians2 = 0) And Changed Then fncSolveTriangle(Run, Rise, Slope, BottomAngle, TopAngle)
+      If (Run = 0 Or Rise = 0 Or Slope = 0 Or TopRadians = 0 Or BottomRadians = 0) And Changed Then fncSolveTriangle(Run, Rise, Slope, BottomAngle, TopAngle)
     End If
   End Sub
 

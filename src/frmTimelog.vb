@@ -7,9 +7,6 @@ Public Class frmTimelog
     Dim xmldoc As ChilkatXml
     Dim strPath As String
 
-    Private Sub TreeView1_AfterSelect(ByVal sender As Object, ByVal e As System.Windows.Forms.TreeViewEventArgs)
-
-    End Sub
     Private Sub frmTimelog_FormClosed(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosedEventArgs) Handles Me.FormClosed
         frm_TimeLog = Nothing
     End Sub
@@ -34,7 +31,7 @@ Public Class frmTimelog
     Private Sub fncFillList()
 
         Dim dblTotal As Double
-        Dim dblDay As Date
+        Dim datDay As Date
         Dim dblDaySum As Double
         Dim dblToday As Double
         Dim CurItem As System.Windows.Forms.ListViewItem
@@ -65,12 +62,12 @@ Public Class frmTimelog
                         Dim tday As ChilkatXml
                         tday = ttask.GetChild(k)
                         ' Removing "Day-" leaves "MM-dd-yyyy", read the same in every culture.
-                        dblDay = Date.ParseExact(Replace(tday.Tag, "Day-", ""), "MM-dd-yyyy", Globalization.CultureInfo.InvariantCulture)
-                        If dblDay >= DateTimePicker1.Value And dblDay <= DateTimePicker2.Value Then
+                        datDay = Date.ParseExact(Replace(tday.Tag, "Day-", ""), "MM-dd-yyyy", Globalization.CultureInfo.InvariantCulture)
+                        If datDay >= DateTimePicker1.Value And datDay <= DateTimePicker2.Value Then
                             dblTotal += tday.Content
                             dblDaySum += tday.Content
                             'calculate for today
-                            If dblDay.Equals(Date.Today) Then
+                            If datDay.Equals(Date.Today) Then
                                 dblToday += tday.Content
                             End If
                         End If
