@@ -7,14 +7,9 @@ Partial Public Class frmBrowser
     Private Sub Timer1_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Timer1.Tick
         Me.Timer1.Stop()
         Try
-            Dim webFile As String
-            ' Set this to the local file path where you want to put the data.
-            Dim localFile As String = System.Windows.Forms.Application.StartupPath & "\" & "Links.cfg"
-
-            Dim name As String = "/Links.cfg"
-            Dim url As String = My.Settings.LinksURL
-
-            webFile = url & name
+            ' The links file beside the program, and its copy on the host.
+            Dim localFile As String = System.Windows.Forms.Application.StartupPath & "\Links.cfg"
+            Dim webFile As String = My.Settings.LinksURL & "/Links.cfg"
 
             'Forms the web request. The actual request is made by .GetResponse() further down.
             Dim myWebRequest As HttpWebRequest = WebRequest.Create(webFile)
@@ -24,9 +19,9 @@ Partial Public Class frmBrowser
                 ' The file is downloaded again only when the host's copy has changed since the last
                 ' download, which is recorded once the file is written.
                 If Not myWebResponse.LastModified.ToString = GetSetting("GalleFen", "Browser", "LastUpdatedDate", "") Then
-                    'check if file exists... delte if it does.
-                    If File.Exists(Application.StartupPath & "\Links.cfg") Then
-                        Kill(Application.StartupPath & "\Links.cfg")
+                    'check if file exists... delete if it does.
+                    If File.Exists(localFile) Then
+                        Kill(localFile)
                     End If
 
                     'The response stream from the request for data
