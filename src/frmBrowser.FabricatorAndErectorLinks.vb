@@ -1,10 +1,6 @@
 Partial Public Class frmBrowser
     Inherits System.Windows.Forms.Form
 
-#Region "Variables"
-
-#End Region
-
 #Region "Navigation Events"
 
     ''' <summary>
