@@ -4,7 +4,7 @@ Module ModuleTrig
   ''                                                                                                               TRIGONOMETRY
   '' ######################################################################################################################
   '' ######################################################################################################################
-  Public Sub fncSolveTriangle(ByRef Run As Double, ByRef Rise As Double, ByRef Slope As Double, _
+  Public Sub subSolveTriangle(ByRef Run As Double, ByRef Rise As Double, ByRef Slope As Double, _
                               ByRef BottomAngle As Double, ByRef TopAngle As Double)
     ' Solves a right triangle in place through the ByRef arguments. A zero in any argument means
     ' unknown, so a true zero cannot be entered. TopAngle lies opposite Run, BottomAngle lies
@@ -98,7 +98,7 @@ Module ModuleTrig
                                TopAngle <> OldTopAngle Or BottomAngle <> OldBottomAngle
       ' This repeats while a value is still unknown and the last pass changed something. When
       ' nothing new can be derived, Changed is False and the recursion ends.
-      If (Run = 0 Or Rise = 0 Or Slope = 0 Or TopRadians = 0 Or BottomRadians = 0) And Changed Then fncSolveTriangle(Run, Rise, Slope, BottomAngle, TopAngle)
+      If (Run = 0 Or Rise = 0 Or Slope = 0 Or TopRadians = 0 Or BottomRadians = 0) And Changed Then subSolveTriangle(Run, Rise, Slope, BottomAngle, TopAngle)
     End If
   End Sub
 

@@ -1,7 +1,7 @@
 Imports CHILKATXMLLib
 ''' <summary>
 ''' Lists the tasks in TimeLog.xml by project. Every edit changes the loaded document, saves the
-''' whole file and rebuilds the list with fncFillList.
+''' whole file and rebuilds the list with subFillList.
 ''' </summary>
 Public Class frmTimelog
     Dim xmldoc As ChilkatXml
@@ -15,11 +15,11 @@ Public Class frmTimelog
     Private Sub frmTimelog_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         strPath = Application.StartupPath
         strPath += "\TimeLog.xml"
-        ' Both pickers must be set before fncFillList runs, because the hour sums read them as an
+        ' Both pickers must be set before subFillList runs, because the hour sums read them as an
         ' inclusive range. Setting both to today shows only today's hours.
         DateTimePicker1.Value = Date.Today
         DateTimePicker2.Value = Date.Today
-        fncFillList()
+        subFillList()
 
     End Sub
     ''' <summary>
@@ -28,7 +28,7 @@ Public Class frmTimelog
     ''' the item's Tag. With no file, an empty document is used, and the first save creates the
     ''' file.
     ''' </summary>
-    Private Sub fncFillList()
+    Private Sub subFillList()
 
         Dim dblTotal As Double
         Dim datDay As Date
@@ -109,7 +109,7 @@ Public Class frmTimelog
             End If
         End If
         xmldoc.SaveXml(strPath)
-        fncFillList()
+        subFillList()
     End Sub
 
     Private Sub ToolStripButtonDeleteProject_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripButtonDeleteProject.Click
@@ -117,7 +117,7 @@ Public Class frmTimelog
         If ListView1.SelectedItems.Count = 0 Then Exit Sub
         xmldoc.RemoveChild(ListView1.SelectedItems(0).Group.Name)
         xmldoc.SaveXml(strPath)
-        fncFillList()
+        subFillList()
     End Sub
 
     Private Sub ToolStripButtonTaskEdit_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripButtonTaskEdit.Click
@@ -141,7 +141,7 @@ Public Class frmTimelog
             xmlItem.Tag = strtag
             xmlItem.Content = strname
             xmldoc.SaveXml(strPath)
-            fncFillList()
+            subFillList()
         End If
     End Sub
 
@@ -162,15 +162,15 @@ Public Class frmTimelog
             If msg = MsgBoxResult.Yes Then
                 xmldoc.RemoveChild(ListView1.SelectedItems(0).Group.Name)
                 xmldoc.SaveXml(strPath)
-                fncFillList()
+                subFillList()
             End If
         Else
             xmlgroup.RemoveChild(ListView1.SelectedItems(0).Tag)
             xmldoc.SaveXml(strPath)
-            fncFillList()
+            subFillList()
         End If
         xmldoc.SaveXml(strPath)
-        fncFillList()
+        subFillList()
     End Sub
 
 
@@ -199,7 +199,7 @@ Public Class frmTimelog
             End If
         End If
         xmldoc.SaveXml(strPath)
-        fncFillList()
+        subFillList()
     End Sub
 
 

@@ -1,17 +1,17 @@
 ''' <summary>
-''' Solves a right triangle with ModuleTrig.fncSolveTriangle from the values typed in the boxes.
+''' Solves a right triangle with ModuleTrig.subSolveTriangle from the values typed in the boxes.
 ''' </summary>
 Public Class frmToolbox
 
     Private Sub ButtonSolve_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ButtonSolve.Click
-        ' An empty box reads as 0, which fncSolveTriangle takes as unknown.
+        ' An empty box reads as 0, which subSolveTriangle takes as unknown.
         Dim dblRun As Double = Val(TextBoxRun.Text)
         Dim dblRise As Double = Val(TextBoxRise.Text)
         Dim dblSlope As Double = Val(TextBoxSlope.Text)
         Dim dblBottomAngle As Double = Val(TextBoxBottomAngle.Text)
         Dim dblTopAngle As Double = Val(TextBoxTopAngle.Text)
 
-        fncSolveTriangle(dblRun, dblRise, dblSlope, dblBottomAngle, dblTopAngle)
+        subSolveTriangle(dblRun, dblRise, dblSlope, dblBottomAngle, dblTopAngle)
 
         TextBoxRun.Text = fncShowValue(dblRun)
         TextBoxRise.Text = fncShowValue(dblRise)
